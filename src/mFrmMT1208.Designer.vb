@@ -1850,7 +1850,7 @@ Partial Class mFrmMT1208
         Me.txtKANA.NnsMaxByte = F郵便
         Me.txtKANA.NnsMaxValue = CType(9999, Decimal)
         Me.txtKANA.NnsMinValue = CType(0, Decimal)
-        Me.txtKANA.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.FLOAT
+        Me.txtKANA.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.EisuKana
         Me.txtKANA.NnsMsg = ""
         Me.txtKANA.NnsNextFocus = True
         Me.txtKANA.NnsOnlyChar = ""

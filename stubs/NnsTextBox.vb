@@ -1,0 +1,127 @@
+' Stand-in for the company's control library: the input box NnsTextBox (not the original code).
+' Only the members the forms use.
+Imports System.ComponentModel
+
+Namespace NnsTextBox
+
+    Public Class NnsTextBox
+        Inherits TextBox
+
+        Public Enum USE_MODE
+            NUMBER
+            FLOAT
+            DACY
+            EisuKana
+            STRING_ONLY
+            DecimalTwoPlace
+            Zero_OR_One
+            自然数
+            小数整数指定
+        End Enum
+
+        Public Enum CHAR_MODE
+            EisuKana
+        End Enum
+
+        Public Property NnsMode As USE_MODE = USE_MODE.EisuKana
+        Public Property NnsCharMode As CHAR_MODE
+        Public Property NnsMinValue As Decimal
+        Public Property NnsMaxValue As Decimal
+        Public Property NnsMsg As String = ""
+        Public Property NnsFormat As String = ""
+        Public Property NnsMaxByte As Integer
+        Public Property NnsExitCheck As Boolean = True
+        Public Property NnsNextFocus As Boolean = True
+        Public Property NnsSelAll As Boolean
+        Public Property NnsDecimal As Integer
+        Public Property NnsDefault As String = ""
+        Public Property NnsOnlyChar As String = ""
+        Public Property Nnsﾏｲﾅｽ As Boolean
+        Public Property NnsErrValue As Boolean
+        Public Shared Property NnsErrValueSh As Boolean
+
+        ' Stands for the reading that a Japanese input method hands the original box.
+        Public Event NnsFurigana(ByVal strFurigana As String)
+
+        Private Shared ReadOnly SJIS As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
+        Private mstrBefore As String = ""
+        Private mblnLeft As Boolean
+
+        Private ReadOnly Property IsText As Boolean
+            Get
+                Return NnsMode = USE_MODE.EisuKana OrElse NnsMode = USE_MODE.STRING_ONLY
+            End Get
+        End Property
+
+        Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
+            If Not Char.IsControl(e.KeyChar) Then
+                Dim blnRefuse As Boolean =
+                    (NnsOnlyChar <> "" AndAlso NnsOnlyChar.IndexOf(e.KeyChar) < 0) OrElse
+                    (e.KeyChar = "-"c AndAlso Not IsText AndAlso Not Nnsﾏｲﾅｽ) OrElse
+                    (NnsMaxByte > 0 AndAlso SJIS.GetByteCount(Text) - SJIS.GetByteCount(SelectedText) + SJIS.GetByteCount(e.KeyChar.ToString) > NnsMaxByte)
+                If blnRefuse Then e.Handled = True
+            End If
+            MyBase.OnKeyPress(e)
+        End Sub
+
+        Protected Overrides Sub OnKeyDown(ByVal e As KeyEventArgs)
+            MyBase.OnKeyDown(e)
+            If e.KeyCode = Keys.Enter AndAlso NnsNextFocus AndAlso Not e.Handled Then
+                e.Handled = True
+                FindForm().SelectNextControl(Me, True, True, True, True)
+            End If
+        End Sub
+
+        Protected Overrides Sub OnEnter(ByVal e As EventArgs)
+            MyBase.OnEnter(e)
+            If NnsSelAll Then SelectAll()
+        End Sub
+
+        Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
+            MyBase.OnTextChanged(e)
+            Dim strBefore As String = mstrBefore
+            mstrBefore = Text
+            If Not Focused Then Exit Sub
+            If Text = "" Then
+                RaiseEvent NnsFurigana("")
+            ElseIf Text.Length > strBefore.Length AndAlso Text.StartsWith(strBefore) Then
+                RaiseEvent NnsFurigana(StrConv(Text.Substring(strBefore.Length), VbStrConv.Katakana))
+            End If
+        End Sub
+
+        ' Mono raises Leave, then Validating, then LostFocus: the check runs after the form's Leave
+        ' handlers and before its LostFocus handlers, and only after a Leave (not when a form closes).
+        Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+            MyBase.OnLeave(e)
+            mblnLeft = True
+        End Sub
+
+        Protected Overrides Sub OnValidating(ByVal e As CancelEventArgs)
+            MyBase.OnValidating(e)
+            If Not mblnLeft Then Exit Sub
+            mblnLeft = False
+            If Not NnsExitCheck Then Exit Sub
+            If Text.Trim = "" Then Text = NnsDefault
+            If IsText Then Exit Sub
+
+            Dim strValue As String = Text.Trim.Replace(",", "").Replace("/", "").Replace("%", "").Trim
+            Dim strSign As String = ""
+            If strValue.StartsWith("-") Then strSign = "-" : strValue = strValue.Substring(1)
+            Dim decValue As Decimal
+            If Decimal.TryParse(strSign & strValue.Replace("-", ""), Globalization.NumberStyles.Number,
+                                Globalization.CultureInfo.InvariantCulture, decValue) AndAlso
+               decValue >= NnsMinValue AndAlso decValue <= NnsMaxValue Then
+                NnsErrValue = False
+                NnsErrValueSh = False
+                If NnsFormat <> "" Then Text = Format(decValue, NnsFormat)
+            Else
+                NnsErrValue = True
+                NnsErrValueSh = True
+                MsgBox(NnsMsg)
+                e.Cancel = True
+            End If
+        End Sub
+
+    End Class
+
+End Namespace

@@ -1,0 +1,97 @@
+-- Stand-in for the company's Oracle database: the tables the data stand-ins use (PostgreSQL).
+-- siire: one column per field of clsSIIRE.mclsSIIRE.Data, in the same order (item i of the
+-- screen is column i - 1), then the registering staff.
+CREATE TABLE siire (
+    kaisya integer NOT NULL DEFAULT 0,
+    cd integer NOT NULL DEFAULT 0,
+    nm varchar(60) NOT NULL DEFAULT '',
+    kana varchar(60) NOT NULL DEFAULT '',
+    daihy varchar(60) NOT NULL DEFAULT '',
+    zipcd varchar(60) NOT NULL DEFAULT '',
+    addr1 varchar(60) NOT NULL DEFAULT '',
+    addr2 varchar(60) NOT NULL DEFAULT '',
+    tel varchar(60) NOT NULL DEFAULT '',
+    fax varchar(60) NOT NULL DEFAULT '',
+    mail varchar(60) NOT NULL DEFAULT '',
+    chiku integer NOT NULL DEFAULT 0,
+    bubik numeric(8,2) NOT NULL DEFAULT 0,
+    sougaku integer NOT NULL DEFAULT 0,
+    sime1 integer NOT NULL DEFAULT 0,
+    sime2 integer NOT NULL DEFAULT 0,
+    sime3 integer NOT NULL DEFAULT 0,
+    sime4 integer NOT NULL DEFAULT 0,
+    sime5 integer NOT NULL DEFAULT 0,
+    sime6 integer NOT NULL DEFAULT 0,
+    saito_tuki integer NOT NULL DEFAULT 0,
+    saito_hi integer NOT NULL DEFAULT 0,
+    taxkubn integer NOT NULL DEFAULT 0,
+    taxcomp integer NOT NULL DEFAULT 0,
+    fbank varchar(60) NOT NULL DEFAULT '',
+    fbankcd integer NOT NULL DEFAULT 0,
+    fsten varchar(60) NOT NULL DEFAULT '',
+    fstencd integer NOT NULL DEFAULT 0,
+    kkubn integer NOT NULL DEFAULT 0,
+    fkoza bigint NOT NULL DEFAULT 0,
+    fname varchar(60) NOT NULL DEFAULT '',
+    fnamekana varchar(60) NOT NULL DEFAULT '',
+    tesu1 integer NOT NULL DEFAULT 0,
+    tesu2 integer NOT NULL DEFAULT 0,
+    hakubn integer NOT NULL DEFAULT 0,
+    hahou integer NOT NULL DEFAULT 0,
+    eostesu1 integer NOT NULL DEFAULT 0,
+    eostesu2 numeric(8,2) NOT NULL DEFAULT 0,
+    ohkbn integer NOT NULL DEFAULT 0,
+    warek integer NOT NULL DEFAULT 0,
+    jdokubn integer NOT NULL DEFAULT 0,
+    cycle1 integer NOT NULL DEFAULT 0,
+    cycle2 integer NOT NULL DEFAULT 0,
+    cycle3 integer NOT NULL DEFAULT 0,
+    cycle4 integer NOT NULL DEFAULT 0,
+    cycle5 integer NOT NULL DEFAULT 0,
+    cycle6 integer NOT NULL DEFAULT 0,
+    cycle7 integer NOT NULL DEFAULT 0,
+    ncycle1 integer NOT NULL DEFAULT 0,
+    ncycle2 integer NOT NULL DEFAULT 0,
+    ncycle3 integer NOT NULL DEFAULT 0,
+    ncycle4 integer NOT NULL DEFAULT 0,
+    ncycle5 integer NOT NULL DEFAULT 0,
+    ncycle6 integer NOT NULL DEFAULT 0,
+    ncycle7 integer NOT NULL DEFAULT 0,
+    hyudenline integer NOT NULL DEFAULT 0,
+    cyouai integer NOT NULL DEFAULT 0,
+    site1 integer NOT NULL DEFAULT 0,
+    site2 integer NOT NULL DEFAULT 0,
+    site3 integer NOT NULL DEFAULT 0,
+    site4 integer NOT NULL DEFAULT 0,
+    site5 integer NOT NULL DEFAULT 0,
+    site6 integer NOT NULL DEFAULT 0,
+    ndates integer NOT NULL DEFAULT 0,
+    ndatee integer NOT NULL DEFAULT 0,
+    tnmtno integer NOT NULL DEFAULT 0,
+    pgmid varchar(60) NOT NULL DEFAULT '',
+    tanto bigint NOT NULL DEFAULT 0,
+    PRIMARY KEY (kaisya, cd)
+);
+
+CREATE TABLE tanto (
+    kaisya integer NOT NULL,
+    cd bigint NOT NULL,
+    nm varchar(40) NOT NULL,
+    password integer NOT NULL DEFAULT 0,
+    level integer NOT NULL DEFAULT 0,
+    PRIMARY KEY (kaisya, cd)
+);
+
+CREATE TABLE zipmf (
+    cd integer PRIMARY KEY,
+    nm1 varchar(60) NOT NULL DEFAULT '',
+    nm2 varchar(60) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE msg (
+    kbn1 integer NOT NULL,
+    kbn2 integer NOT NULL,
+    msg1 varchar(200) NOT NULL,
+    msg2 varchar(200) NOT NULL DEFAULT '',
+    PRIMARY KEY (kbn1, kbn2)
+);

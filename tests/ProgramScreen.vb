@@ -1,0 +1,225 @@
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Starts the program as Sub Main does and plays its user: the program runs on a UI thread of
+''' its own, and the test thread types, moves the focus, presses keys through the form's own key
+''' handling and answers the modal dialogs, reading what the screen shows.
+''' </summary>
+Public Class ProgramScreen
+    Implements IDisposable
+
+    Private Shared mctlUI As Control
+    Private Shared mintPending As Integer
+
+    Public ReadOnly Form As mFrmMT1208
+
+    Shared Sub New()
+        ' The UI thread touches no shared field of this class while its initializer runs.
+        Dim evtReady As New ManualResetEvent(False)
+        Dim ctlUI As Control = Nothing
+        Dim thrUI As New Thread(Sub()
+                                    ctlUI = New Control
+                                    ctlUI.CreateControl()
+                                    evtReady.Set()
+                                    Application.Run()
+                                End Sub) With {.IsBackground = True}
+        thrUI.SetApartmentState(ApartmentState.STA)
+        thrUI.Start()
+        evtReady.WaitOne()
+        mctlUI = ctlUI
+    End Sub
+
+    ''' <summary>A fresh start of the program, with its settings changed by <paramref name="setUp"/>.</summary>
+    Public Sub New(Optional ByVal setUp As Action = Nothing)
+        Form = Run(Function()
+                       ModMT1208_Main.sub初期処理()
+                       ' What a new process starts with.
+                       ModMT1208_Main.gintLastNns = 0
+                       NnsTextBox.NnsTextBox.NnsErrValueSh = False
+                       If setUp IsNot Nothing Then setUp()
+                       Return New mFrmMT1208
+                   End Function)
+        Act(Sub()
+                Form.Show()
+                Application.DoEvents()
+            End Sub)
+    End Sub
+
+    Public Shared Function Run(Of T)(ByVal f As Func(Of T)) As T
+        Return CType(mctlUI.Invoke(f), T)
+    End Function
+
+    ''' <summary>Does what the user does, then waits until it is done or a dialog waits for an answer.</summary>
+    Public Sub Act(ByVal a As Action)
+        Interlocked.Increment(mintPending)
+        mctlUI.BeginInvoke(Sub()
+                               Try
+                                   a()
+                               Finally
+                                   Interlocked.Decrement(mintPending)
+                               End Try
+                           End Sub)
+        Settle()
+    End Sub
+
+    Private Sub Settle()
+        Dim dtmEnd As Date = Now.AddSeconds(30)
+        Do While Now < dtmEnd
+            If mintPending = 0 Then
+                Run(Function() Application.OpenForms.Count)
+                Exit Sub
+            End If
+            If Dialog() IsNot Nothing Then Exit Sub
+            Thread.Sleep(50)
+        Loop
+        Throw New TimeoutException("the screen did not settle")
+    End Sub
+
+    ''' <summary>The modal dialog open over the program, or Nothing.</summary>
+    Public Function Dialog() As Form
+        Return Run(Function() Application.OpenForms.Cast(Of Form).LastOrDefault(
+                       Function(f) f IsNot Form AndAlso f.Visible AndAlso f.Modal))
+    End Function
+
+    ''' <summary>Waits for the next dialog, reads its text, answers it and returns the text.</summary>
+    Public Function Answer(Optional ByVal result As DialogResult = DialogResult.OK, Optional ByVal fill As Action(Of Form) = Nothing) As String
+        Dim dtmEnd As Date = Now.AddSeconds(20)
+        Dim dlg As Form = Dialog()
+        Do While dlg Is Nothing
+            If Now > dtmEnd Then Throw New TimeoutException("no dialog opened")
+            Thread.Sleep(50)
+            dlg = Dialog()
+        Loop
+        Dim strText As String = Run(Function() DialogText(dlg))
+        Act(Sub()
+                If fill IsNot Nothing Then fill(dlg)
+                Dim btn As Button = AllControls(dlg).OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = result)
+                If btn Is Nothing Then dlg.DialogResult = result Else btn.PerformClick()
+            End Sub)
+        Return strText
+    End Function
+
+    ''' <summary>Answers a dialog of the stand-ins: fills its boxes by name, then presses its button.</summary>
+    Public Function AnswerWith(ByVal strButton As String, ByVal ParamArray strBoxValues() As String) As String
+        Return Answer(DialogResult.None, Sub(dlg)
+                                             For i As Integer = 0 To strBoxValues.Length - 1 Step 2
+                                                 dlg.Controls.Find(strBoxValues(i), True)(0).Text = strBoxValues(i + 1)
+                                             Next
+                                             CType(dlg.Controls.Find(strButton, True)(0), Button).PerformClick()
+                                         End Sub)
+    End Function
+
+    ''' <summary>A message box's text is its message; another dialog's is its title.</summary>
+    Private Shared Function DialogText(ByVal dlg As Form) As String
+        Dim fld As FieldInfo = dlg.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Return If(fld Is Nothing, dlg.Text, CStr(fld.GetValue(dlg)))
+    End Function
+
+    Private Shared Iterator Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        For Each ctl As Control In parent.Controls
+            Yield ctl
+            For Each child As Control In AllControls(ctl)
+                Yield child
+            Next
+        Next
+    End Function
+
+    Public Function Box(ByVal strName As String) As NnsTextBox.NnsTextBox
+        Return CType(Run(Function() Form.Controls(strName)), NnsTextBox.NnsTextBox)
+    End Function
+
+    Public Function Text(ByVal strName As String) As String
+        Return Run(Function() Form.Controls(strName).Text)
+    End Function
+
+    Public Function Shown(ByVal strName As String) As Boolean
+        Return Run(Function() Form.Controls(strName).Visible)
+    End Function
+
+    ''' <summary>The focused control (a key button of the panel counts as itself).</summary>
+    Public Function Focused() As Control
+        Return Run(Function()
+                       Dim ctl As Control = Form.ActiveControl
+                       Do While TypeOf ctl Is ContainerControl AndAlso CType(ctl, ContainerControl).ActiveControl IsNot Nothing
+                           ctl = CType(ctl, ContainerControl).ActiveControl
+                       Loop
+                       Return ctl
+                   End Function)
+    End Function
+
+    ''' <summary>Clicks into the box and types over what it holds.</summary>
+    Public Sub Type(ByVal strName As String, ByVal strText As String)
+        Dim txt As TextBox = Box(strName)
+        Act(Sub()
+                txt.Focus()
+                txt.SelectAll()
+                txt.SelectedText = strText
+            End Sub)
+    End Sub
+
+    ''' <summary>Types into the box, then presses Enter to leave it.</summary>
+    Public Sub Enter(ByVal strName As String, ByVal strText As String)
+        Type(strName, strText)
+        Key(Keys.Enter)
+    End Sub
+
+    ''' <summary>Presses a key as the keyboard does: the form sees it first (KeyPreview), then the focused control.</summary>
+    Public Sub Key(ByVal k As Keys, Optional ByVal blnShift As Boolean = False)
+        Act(Sub()
+                If blnShift Then Raise(Form, "OnKeyDown", New KeyEventArgs(Keys.ShiftKey Or Keys.Shift))
+                Dim e As New KeyEventArgs(k Or If(blnShift, Keys.Shift, Keys.None))
+                Raise(Form, "OnKeyDown", e)
+                Dim ctl As Control = Focused()
+                If Not e.Handled AndAlso ctl IsNot Nothing Then
+                    If TypeOf ctl Is Button AndAlso k = Keys.Enter Then CType(ctl, Button).PerformClick() Else Raise(ctl, "OnKeyDown", e)
+                End If
+                Raise(Form, "OnKeyUp", New KeyEventArgs(k))
+                If blnShift Then Raise(Form, "OnKeyUp", New KeyEventArgs(Keys.ShiftKey))
+            End Sub)
+    End Sub
+
+    Private Shared Sub Raise(ByVal ctl As Control, ByVal strMethod As String, ByVal e As KeyEventArgs)
+        GetType(Control).GetMethod(strMethod, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, {e})
+    End Sub
+
+    Public ReadOnly Property Panel As cntFkeyPanel.cntFkeyPanel
+        Get
+            Return CType(Run(Function() Form.Controls("CntFP")), cntFkeyPanel.cntFkeyPanel)
+        End Get
+    End Property
+
+    ''' <summary>The header's strings (0 title … 9 staff name).</summary>
+    Public Function Header(ByVal i As Integer) As String
+        Return Run(Function() CType(Form.Controls("CntHP"), cntHaedPanel.cntHeadPanel).mcntHP_NAME(i))
+    End Function
+
+    ''' <summary>The panel's message line.</summary>
+    Public Function PanelMessage() As String
+        Return Run(Function() Panel.Controls.OfType(Of Label).First.Text)
+    End Function
+
+    Public Function Mode() As String
+        Return Text("lbl処理区分")
+    End Function
+
+    Public Shared Function Sql(ByVal strSQL As String, ByVal ParamArray objValues() As Object) As DataTable
+        Return clsCommDB.clsCommDB.Query(strSQL, objValues)
+    End Function
+
+    Public Shared Sub Exec(ByVal strSQL As String, ByVal ParamArray objValues() As Object)
+        clsCommDB.clsCommDB.Execute(strSQL, objValues)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Run(Function()
+                For Each dlg As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList
+                    dlg.DialogResult = DialogResult.Cancel
+                Next
+                Form.Dispose()
+                clsCommDB.clsCommDB.mcnDB.Close()
+                Return True
+            End Function)
+    End Sub
+
+End Class
