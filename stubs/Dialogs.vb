@@ -2,6 +2,7 @@
 ' master search, the postal registration and the supplier output. Rows come from the database
 ' through the data stand-ins.
 Imports System.IO
+Imports System.Linq
 
 Namespace frmPassWord
 
@@ -66,6 +67,7 @@ Namespace frmMs_Get
         Private ReadOnly txtCond(1) As TextBox
         Private ReadOnly btnOK As New Button With {.Name = "btnOK", .Text = "OK", .Dock = DockStyle.Bottom}
         Private mdtRows As DataTable
+        Private mctlOpener As Control
 
         Public Sub New()
             Text = "検索"
@@ -81,6 +83,19 @@ Namespace frmMs_Get
             Controls.AddRange({lstRows, pnlCond, btnOK})
             AddHandler btnOK.Click, Sub() subPick()
             AddHandler lstRows.DoubleClick, Sub() subPick()
+        End Sub
+
+        ' As a modal dialog on Windows, gives the focus back to the control of the form that opened
+        ' it before ShowDialog returns (the form moves on from there).
+        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+            Dim frmOpener As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f IsNot Me AndAlso f.Visible)
+            mctlOpener = If(frmOpener Is Nothing, Nothing, frmOpener.ActiveControl)
+            MyBase.OnLoad(e)
+        End Sub
+
+        Protected Overrides Sub OnFormClosed(ByVal e As FormClosedEventArgs)
+            MyBase.OnFormClosed(e)
+            If mctlOpener IsNot Nothing Then mctlOpener.Focus()
         End Sub
 
         Protected Overrides Sub OnShown(ByVal e As EventArgs)
@@ -107,7 +122,8 @@ Namespace frmMs_Get
             MyBase.OnShown(e)
         End Sub
 
-        ' Lists the rows whose code is within each set condition's range and begins with its text.
+        ' Lists the rows whose code is within each set condition's range (where one is given) and
+        ' begins with its text.
         Private Sub subFill()
             If mdtRows Is Nothing Then Exit Sub
             Dim blnFlag() As Boolean = {mblnInCond1_Flag, mblnInCond2_Flag}
@@ -118,7 +134,7 @@ Namespace frmMs_Get
                 Dim lngCD As Long = CLng(row(0))
                 Dim blnShow As Boolean = True
                 For i As Integer = 0 To 1
-                    If blnFlag(i) AndAlso (lngCD < lngFrom(i) OrElse lngCD > lngTo(i) OrElse
+                    If blnFlag(i) AndAlso (lngTo(i) > 0 AndAlso (lngCD < lngFrom(i) OrElse lngCD > lngTo(i)) OrElse
                                            Not CStr(lngCD).StartsWith(txtCond(i).Text.Trim)) Then blnShow = False
                 Next
                 If blnShow Then lstRows.Items.Add(New ListRow(row))

@@ -1,6 +1,5 @@
 ' Stand-in for the company's control library: the input box NnsTextBox (not the original code).
 ' Only the members the forms use.
-Imports System.ComponentModel
 
 Namespace NnsTextBox
 
@@ -89,18 +88,24 @@ Namespace NnsTextBox
             End If
         End Sub
 
-        ' Mono raises Leave, then Validating, then LostFocus: the check runs after the form's Leave
-        ' handlers and before its LostFocus handlers, and only after a Leave (not when a form closes).
+        ' Mono raises Leave before the next control is active, and the form's Leave handlers read
+        ' ActiveControl as the control that takes the focus, as on Windows: the Leave event is held
+        ' until LostFocus, when it is. The check follows the form's Leave handlers and precedes its
+        ' LostFocus handlers.
         Protected Overrides Sub OnLeave(ByVal e As EventArgs)
-            MyBase.OnLeave(e)
             mblnLeft = True
         End Sub
 
-        Protected Overrides Sub OnValidating(ByVal e As CancelEventArgs)
-            MyBase.OnValidating(e)
-            If Not mblnLeft Then Exit Sub
-            mblnLeft = False
-            If Not NnsExitCheck Then Exit Sub
+        Protected Overrides Sub OnLostFocus(ByVal e As EventArgs)
+            If mblnLeft Then
+                mblnLeft = False
+                MyBase.OnLeave(e)
+                If NnsExitCheck Then subExitCheck()
+            End If
+            MyBase.OnLostFocus(e)
+        End Sub
+
+        Private Sub subExitCheck()
             If Text.Trim = "" Then Text = NnsDefault
             If IsText Then Exit Sub
 
@@ -118,7 +123,8 @@ Namespace NnsTextBox
                 NnsErrValue = True
                 NnsErrValueSh = True
                 MsgBox(NnsMsg)
-                e.Cancel = True
+                ' The box keeps the focus once the move under way is over.
+                If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Focus))
             End If
         End Sub
 

@@ -28,4 +28,112 @@ Public Class JobTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Job03_RegisterInsertsTheNewSupplier()
+        Using s As New ProgramScreen
+            ProgramScreen.Supplier(2001)
+            s.Enter("txtCD", "2001")
+            Assert.Equal("新規登録", s.Mode())
+            Assert.Equal({"2001", " 自仕入先　", "1"}, {s.Text("txtCYOUAICD"), s.Text("lblCYOUAINM"), s.Text("txtSI22")})
+            s.Type("txtNM", "やまだ")
+            s.Type("txtSI9", "03-5555-6666")
+            s.Key(Keys.F12)
+            Assert.Equal("新規登録します。よろしいですか？", s.Answer(DialogResult.Yes))
+            Assert.Equal("仕入先番号 : 2001 を新規登録しました。", s.PanelMessage())
+            Assert.Equal("", s.Text("txtNM"))
+            Dim row As DataRow = ProgramScreen.Sql("SELECT * FROM siire WHERE kaisya = 1 AND cd = 2001").Rows(0)
+            Assert.Equal({"やまだ", "ﾔﾏﾀﾞ", "03-5555-6666", "2001", "1", "101", "3", "MT1208"},
+                         {row("nm"), row("kana"), row("tel"), row("cyouai"), row("saito_hi"), row("tanto"), row("tnmtno"), row("pgmid")}.Select(Function(o) o.ToString))
+            ' It comes back when its code is typed again.
+            s.Enter("txtCD", "2001")
+            Assert.Equal({"変更", "やまだ", "03-5555-6666"}, {s.Mode(), s.Text("txtNM"), s.Text("txtSI9")})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job04_ChangeWritesTheEditedFields()
+        Using s As New ProgramScreen
+            ProgramScreen.Supplier(2002, "変更前商事")
+            s.Enter("txtCD", "2002")
+            s.Type("txtNM", "変更後商事")
+            s.Key(Keys.F12)
+            Assert.Equal("変更登録します。よろしいですか？", s.Answer(DialogResult.Yes))
+            Assert.Equal("仕入先番号 : 2002 を変更登録しました。", s.PanelMessage())
+            Assert.Equal("変更後商事", ProgramScreen.Sql("SELECT nm FROM siire WHERE kaisya = 1 AND cd = 2002").Rows(0)(0))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job05_DeleteRemovesTheSupplier()
+        Using s As New ProgramScreen
+            ProgramScreen.Supplier(2003, "削除商事")
+            s.Key(Keys.F8)
+            ' The mode key moves the focus to the form's first remembered field; the blank code box is refused.
+            Assert.Equal("入力は 1-999999 です。", s.Answer())
+            s.Enter("txtCD", "2003")
+            Assert.Equal({"削除", "削除商事"}, {s.Mode(), s.Text("txtNM")})
+            s.Key(Keys.F12)
+            Assert.Equal("削除します。よろしいですか？", s.Answer(DialogResult.Yes))
+            Assert.Equal("仕入先番号 : 2003 を削除しました。", s.PanelMessage())
+            Assert.Equal(0, ProgramScreen.Sql("SELECT * FROM siire WHERE kaisya = 1 AND cd = 2003").Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job06_ModeKeysSetTheModeAndF3AbandonsTheEntry()
+        Using s As New ProgramScreen
+            s.Enter("txtCD", "1001")
+            s.Key(Keys.F3)
+            For Each k In {(Keys.F6, "新規登録", ModMT1208_Main.gcolB新規), (Keys.F7, "変更", ModMT1208_Main.gcolB変更),
+                           (Keys.F8, "削除", ModMT1208_Main.gcolB削除), (Keys.F5, "フリー", ModMT1208_Main.gcolBフリー)}
+                s.Key(k.Item1)
+                Assert.Equal({k.Item2, k.Item3.Name}, {s.Mode(), s.Run(Function() s.Form.BackColor.Name)})
+            Next
+            s.Enter("txtCD", "1001")
+            Assert.Equal("変更", s.Mode())
+            s.Key(Keys.F3)
+            Assert.Equal({"", "", "フリー"}, {s.Text("txtCD"), s.Text("txtSI9"), s.Mode()})
+            Assert.True(s.Run(Function() s.Box("txtCD").Enabled))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job07_F1ClosesTheProgram()
+        Using s As New ProgramScreen
+            s.Key(Keys.F1)
+            Assert.False(s.Run(Function() s.Form.Visible))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job08_OutputWritesTheSupplierMaster()
+        Using s As New ProgramScreen
+            Dim strPath As String = IO.Path.GetTempFileName()
+            s.Key(Keys.F9)
+            s.Answer(DialogResult.None, Sub(dlg)
+                                            dlg.Controls("txtPath").Text = strPath
+                                            CType(dlg.Controls("btnOut"), Button).PerformClick()
+                                        End Sub)
+            Assert.Contains(" 件を出力しました。", s.Answer())
+            Dim strLines() As String = IO.File.ReadAllLines(strPath, Text.Encoding.GetEncoding("Shift_JIS"))
+            Assert.StartsWith("仕入先コード,仕入先名,仕入先名カナ,代表者名,郵便番号,", strLines(0))
+            Assert.Contains(strLines, Function(l) l.StartsWith("1001,東西商事,ﾄｳｻﾞｲｼｮｳｼﾞ,,100-0001,"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job09_SearchPutsThePickedCodeInAndLooksItUp()
+        Using s As New ProgramScreen
+            s.Key(Keys.F11)
+            s.Pick("1001")
+            Assert.Equal({"1001", "東西商事", "変更"}, {s.Text("txtCD"), s.Text("txtNM"), s.Mode()})
+            ' With 検索=1, Home on the code box opens the supplier pick list.
+            s.Key(Keys.F3)
+            ModMT1208_Main.gintIni検索 = 1
+            s.Key(Keys.Home)
+            s.Pick("1001")
+            Assert.Equal({"1001", "東西商事"}, {s.Text("txtCD"), s.Text("txtNM")})
+        End Using
+    End Sub
+
 End Class

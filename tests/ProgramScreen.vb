@@ -11,6 +11,7 @@ Public Class ProgramScreen
 
     Private Shared mctlUI As Control
     Private Shared mintPending As Integer
+    Private Shared mexcUI As Exception
 
     Public ReadOnly Form As mFrmMT1208
 
@@ -21,6 +22,7 @@ Public Class ProgramScreen
         Dim thrUI As New Thread(Sub()
                                     ctlUI = New Control
                                     ctlUI.CreateControl()
+                                    AddHandler Application.ThreadException, Sub(o, e) mexcUI = e.Exception
                                     evtReady.Set()
                                     Application.Run()
                                 End Sub) With {.IsBackground = True}
@@ -66,6 +68,11 @@ Public Class ProgramScreen
     Private Sub Settle()
         Dim dtmEnd As Date = Now.AddSeconds(30)
         Do While Now < dtmEnd
+            If mexcUI IsNot Nothing Then
+                Dim exc As Exception = mexcUI
+                mexcUI = Nothing
+                Throw New Exception("the program failed", exc)
+            End If
             If mintPending = 0 Then
                 Run(Function() Application.OpenForms.Count)
                 Exit Sub
@@ -91,6 +98,7 @@ Public Class ProgramScreen
             Thread.Sleep(50)
             dlg = Dialog()
         Loop
+        Run(Function() Application.OpenForms.Count) ' lets the dialog finish opening (Shown)
         Dim strText As String = Run(Function() DialogText(dlg))
         Act(Sub()
                 If fill IsNot Nothing Then fill(dlg)
@@ -165,19 +173,29 @@ Public Class ProgramScreen
     End Sub
 
     ''' <summary>Presses a key as the keyboard does: the form sees it first (KeyPreview), then the focused control.</summary>
-    Public Sub Key(ByVal k As Keys, Optional ByVal blnShift As Boolean = False)
+    Public Sub Key(ByVal k As Keys, Optional ByVal blnShift As Boolean = False, Optional ByVal target As Form = Nothing)
+        Dim frm As Form = If(target, Form)
         Act(Sub()
-                If blnShift Then Raise(Form, "OnKeyDown", New KeyEventArgs(Keys.ShiftKey Or Keys.Shift))
+                If blnShift Then Raise(frm, "OnKeyDown", New KeyEventArgs(Keys.ShiftKey Or Keys.Shift))
                 Dim e As New KeyEventArgs(k Or If(blnShift, Keys.Shift, Keys.None))
-                Raise(Form, "OnKeyDown", e)
-                Dim ctl As Control = Focused()
+                Raise(frm, "OnKeyDown", e)
+                Dim ctl As Control = If(frm Is Form, Focused(), Nothing)
                 If Not e.Handled AndAlso ctl IsNot Nothing Then
                     If TypeOf ctl Is Button AndAlso k = Keys.Enter Then CType(ctl, Button).PerformClick() Else Raise(ctl, "OnKeyDown", e)
                 End If
-                Raise(Form, "OnKeyUp", New KeyEventArgs(k))
-                If blnShift Then Raise(Form, "OnKeyUp", New KeyEventArgs(Keys.ShiftKey))
+                Raise(frm, "OnKeyUp", New KeyEventArgs(k))
+                If blnShift Then Raise(frm, "OnKeyUp", New KeyEventArgs(Keys.ShiftKey))
             End Sub)
     End Sub
+
+    ''' <summary>Picks the row of a search dialog whose code is strCode.</summary>
+    Public Function Pick(ByVal strCode As String) As String
+        Return Answer(DialogResult.None, Sub(dlg)
+                                             Dim lst As ListBox = CType(dlg.Controls.Find("lstRows", True)(0), ListBox)
+                                             lst.SelectedIndex = lst.FindString(strCode & " ")
+                                             CType(dlg.Controls.Find("btnOK", True)(0), Button).PerformClick()
+                                         End Sub)
+    End Function
 
     Private Shared Sub Raise(ByVal ctl As Control, ByVal strMethod As String, ByVal e As KeyEventArgs)
         GetType(Control).GetMethod(strMethod, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, {e})
@@ -206,6 +224,12 @@ Public Class ProgramScreen
     Public Shared Function Sql(ByVal strSQL As String, ByVal ParamArray objValues() As Object) As DataTable
         Return clsCommDB.clsCommDB.Query(strSQL, objValues)
     End Function
+
+    ''' <summary>Supplier intCode of company 1 as this test needs it: named strName, or absent.</summary>
+    Public Shared Sub Supplier(ByVal intCode As Integer, Optional ByVal strName As String = Nothing)
+        Exec("DELETE FROM siire WHERE kaisya = 1 AND cd = @p0", intCode)
+        If strName IsNot Nothing Then Exec("INSERT INTO siire (kaisya, cd, nm, cyouai) VALUES (1, @p0, @p1, @p0)", intCode, strName)
+    End Sub
 
     Public Shared Sub Exec(ByVal strSQL As String, ByVal ParamArray objValues() As Object)
         clsCommDB.clsCommDB.Execute(strSQL, objValues)
