@@ -136,4 +136,145 @@ Public Class JobTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Job10_ChangeOfStaffSignsInAfterThePassword()
+        Using s As New ProgramScreen
+            Assert.True(s.Shown("txtSI26"))
+            s.Key(Keys.F1, blnShift:=True)
+            s.Pick("102")
+            Assert.Equal("パスワード", s.AnswerWith("btnOK", "txtPassWord", "1234"))
+            Assert.Equal({"102", "佐藤 花子"}, {s.Header(8), s.Header(9)})
+            ' Laid out again for level 3: the bank items (level 2) are hidden.
+            Assert.False(s.Shown("txtSI26"))
+            Assert.True(s.Shown("txtSI9"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job11_SettingsOpenBehindTheSuperPassword()
+        Using s As New ProgramScreen
+            s.Key(Keys.F5, blnShift:=True)
+            s.AnswerWith("btnOK", "txtPassWord", "9999")
+            Dim frmSettings As Form = s.Dialog()
+            Assert.IsType(Of FrmMT1208_設定)(frmSettings)
+            s.Key(Keys.F1, target:=frmSettings)
+            Assert.Null(s.Dialog())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job12_PostalCodeFillsTheAddress()
+        Using s As New ProgramScreen
+            ProgramScreen.Supplier(2004)
+            s.Enter("txtCD", "2004")
+            s.Enter("txtSI6", "1000001")
+            Assert.Equal({"100-0001", "東京都千代田区", "千代田"}, {s.Text("txtSI6"), s.Text("txtSI7"), s.Text("txtSI8")})
+            ' Home on the postal code opens the postal search.
+            s.Type("txtSI7", "")
+            s.Type("txtSI6", "")
+            s.Key(Keys.Home)
+            s.Pick("5300001")
+            Assert.Equal({"5300001", "大阪府大阪市北区", "梅田"}, {s.Text("txtSI6"), s.Text("txtSI7"), s.Text("txtSI8")})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job13_UnknownPostalCodeIsRegistered()
+        Using s As New ProgramScreen
+            ProgramScreen.Supplier(2005)
+            ProgramScreen.Exec("DELETE FROM zipmf WHERE cd = 600001")
+            s.Enter("txtCD", "2005")
+            s.Enter("txtSI6", "0600001")
+            Assert.Equal("郵便番号は未登録です。", s.Answer())
+            s.Key(Keys.F8, blnShift:=True)
+            s.AnswerWith("btnOK", "txtName1", "北海道札幌市中央区", "txtName2", "北一条西")
+            Assert.Equal({"北海道札幌市中央区", "北一条西"}, {s.Text("txtSI7"), s.Text("txtSI8")})
+            Assert.Equal("北海道札幌市中央区", ProgramScreen.Sql("SELECT nm1 FROM zipmf WHERE cd = 600001").Rows(0)(0))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job14_SettlementPartner()
+        Using s As New ProgramScreen
+            ProgramScreen.Supplier(2006)
+            s.Enter("txtCD", "2006")
+            s.Enter("txtCYOUAICD", "0")
+            Assert.Equal({"2006", " 自仕入先　"}, {s.Text("txtCYOUAICD"), s.Text("lblCYOUAINM")})
+            s.Enter("txtCYOUAICD", "1001")
+            Assert.Equal("東西商事", s.Text("lblCYOUAINM"))
+            s.Type("txtCYOUAICD", "")
+            s.Key(Keys.Home)
+            s.Pick("1001")
+            Assert.Equal({"1001", "東西商事"}, {s.Text("txtCYOUAICD"), s.Text("lblCYOUAINM")})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job15_TypingANameFillsItsReading()
+        Using s As New ProgramScreen
+            ProgramScreen.Supplier(2007)
+            s.Enter("txtCD", "2007")
+            s.Type("txtNM", "やまだ")
+            Assert.Equal("ﾔﾏﾀﾞ", s.Text("txtKANA"))
+            s.Type("txtNM", "")
+            Assert.Equal("", s.Text("txtKANA"))
+            ' The account holder's reading is cut to 20 bytes.
+            s.Type("txtSI31", "あいうえおかきくけこさしすせそたちつてとなにぬねの")
+            Assert.Equal("ｱｲｳｴｵｶｷｸｹｺｻｼｽｾｿﾀﾁﾂﾃﾄ", s.Text("txtSI32"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job16_InputRulesRefuseAndFormat()
+        Using s As New ProgramScreen
+            ProgramScreen.Supplier(2008)
+            s.Enter("txtCD", "2008")
+            s.Enter("txtSI15", "32")
+            Assert.Equal(" 入力は 1-31,と　99　です。", s.Answer())
+            Assert.Equal("txtSI15", s.Focused().Name)
+            s.Enter("txtSI15", "31")
+            s.Enter("txtSI13", "5")
+            Assert.Equal("5.00", s.Text("txtSI13"))
+            s.Enter("txtSI14", "5")
+            Assert.Equal("入力は 0, 1 です。", s.Answer())
+            Assert.Equal("txtSI14", s.Focused().Name)
+            ' F12 is refused: the form moves on, and the box in error says so again.
+            s.Key(Keys.F12)
+            Assert.Equal("入力は 0, 1 です。", s.Answer())
+            Assert.Equal(0, ProgramScreen.Sql("SELECT * FROM siire WHERE kaisya = 1 AND cd = 2008").Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job17_FieldsAboveTheStaffLevelStayHidden()
+        Using s As New ProgramScreen(Sub() ModMT1208_Main.glngIni担当者 = 102)
+            Assert.Equal("佐藤 花子", s.Header(9))
+            Assert.False(s.Shown("txtSI26"))
+            Assert.False(s.Shown("lblSI26"))
+            Assert.True(s.Shown("txtSI38"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job18_KeysMoveTheFocusAndShowTheSecondRow()
+        Using s As New ProgramScreen
+            ProgramScreen.Supplier(2009)
+            s.Enter("txtCD", "2009")
+            Assert.Equal("txtNM", s.Focused().Name)
+            s.Key(Keys.Down)
+            Assert.Equal("txtKANA", s.Focused().Name)
+            s.Key(Keys.Up)
+            Assert.Equal("txtNM", s.Focused().Name)
+            s.Key(Keys.PageDown)
+            Assert.Equal("txtSI65", s.Focused().Name)
+            Assert.Equal("日付 yyyy/mm/dd", s.Text("lblMemo1"))
+            s.Key(Keys.Enter)
+            Assert.Equal("F12" & vbCrLf & "実行", s.Focused().Text)
+            s.Key(Keys.PageUp)
+            Assert.Equal("txtNM", s.Focused().Name)
+            s.Act(Sub() s.Form.GetType.GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(s.Form, {New KeyEventArgs(Keys.ShiftKey Or Keys.Shift)}))
+            Assert.Contains("F1 " & vbCrLf & "担当者", s.Run(Function() s.Panel.Controls.OfType(Of Button).Select(Function(b) b.Text).ToList))
+        End Using
+    End Sub
+
 End Class
