@@ -65,7 +65,7 @@ Public Module ModMT1208_Main
     ''' Reads the settings and creates the shared objects, with gobjCommDB connected to the database.
     ''' </summary>
     Public Sub sub初期処理()
-        gstrAPL_PATH = AppDomain.CurrentDomain.BaseDirectory.TrimEnd(Path.DirectorySeparatorChar)
+        gstrAPL_PATH = Path.GetDirectoryName(GetType(ModMT1208_Main).Assembly.Location)
 
         Dim dicIni As New Dictionary(Of String, String)
         For Each strLine As String In File.ReadAllLines(Path.Combine(gstrAPL_PATH, "INI", "MT1208.ini"))

@@ -45,6 +45,8 @@ Namespace NnsTextBox
         Private Shared ReadOnly SJIS As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
         Private mstrBefore As String = ""
         Private mblnLeft As Boolean
+        ' The refused box that takes the focus back; a box passed through on the way is not left.
+        Private Shared mtxtReturning As NnsTextBox
 
         Private ReadOnly Property IsText As Boolean
             Get
@@ -94,13 +96,17 @@ Namespace NnsTextBox
         ' LostFocus handlers.
         Protected Overrides Sub OnLeave(ByVal e As EventArgs)
             mblnLeft = True
+            ' A box that already gave the real focus to a dialog gets no LostFocus: once the move is over.
+            If Not Focused AndAlso IsHandleCreated Then BeginInvoke(New MethodInvoker(Sub() OnLostFocus(e)))
         End Sub
 
         Protected Overrides Sub OnLostFocus(ByVal e As EventArgs)
-            If mblnLeft Then
+            If mblnLeft AndAlso Not Focused Then
                 mblnLeft = False
-                MyBase.OnLeave(e)
-                If NnsExitCheck Then subExitCheck()
+                If mtxtReturning Is Nothing OrElse mtxtReturning Is Me Then
+                    MyBase.OnLeave(e)
+                    If NnsExitCheck Then subExitCheck()
+                End If
             End If
             MyBase.OnLostFocus(e)
         End Sub
@@ -124,7 +130,13 @@ Namespace NnsTextBox
                 NnsErrValueSh = True
                 MsgBox(NnsMsg)
                 ' The box keeps the focus once the move under way is over.
-                If IsHandleCreated Then BeginInvoke(New MethodInvoker(AddressOf Focus))
+                If IsHandleCreated Then
+                    mtxtReturning = Me
+                    BeginInvoke(New MethodInvoker(Sub()
+                                                      Focus()
+                                                      BeginInvoke(New MethodInvoker(Sub() mtxtReturning = Nothing))
+                                                  End Sub))
+                End If
             End If
         End Sub
 

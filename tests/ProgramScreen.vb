@@ -12,6 +12,10 @@ Public Class ProgramScreen
     Private Shared mctlUI As Control
     Private Shared mintPending As Integer
     Private Shared mexcUI As Exception
+    Private Shared mintIdle As Integer
+    Private Shared mintIdleAtAction As Integer
+    ' Every dialog seen, disposed at the end: Mono's forms must not be left to the finalizer.
+    Private Shared ReadOnly mfrmSeen As New HashSet(Of Form)
 
     Public ReadOnly Form As mFrmMT1208
 
@@ -23,6 +27,7 @@ Public Class ProgramScreen
                                     ctlUI = New Control
                                     ctlUI.CreateControl()
                                     AddHandler Application.ThreadException, Sub(o, e) mexcUI = e.Exception
+                                    AddHandler Application.Idle, Sub() Interlocked.Increment(mintIdle)
                                     evtReady.Set()
                                     Application.Run()
                                 End Sub) With {.IsBackground = True}
@@ -57,6 +62,7 @@ Public Class ProgramScreen
         Interlocked.Increment(mintPending)
         mctlUI.BeginInvoke(Sub()
                                Try
+                                   mintIdleAtAction = mintIdle
                                    a()
                                Finally
                                    Interlocked.Decrement(mintPending)
@@ -77,7 +83,11 @@ Public Class ProgramScreen
                 Run(Function() Application.OpenForms.Count)
                 Exit Sub
             End If
-            If Dialog() IsNot Nothing Then Exit Sub
+            ' Waiting in a dialog opened after the action began (twice seen, so not one closing).
+            If mintIdle > mintIdleAtAction AndAlso Dialog() IsNot Nothing Then
+                Thread.Sleep(100)
+                If mintPending > 0 AndAlso Dialog() IsNot Nothing Then Exit Sub
+            End If
             Thread.Sleep(50)
         Loop
         Throw New TimeoutException("the screen did not settle")
@@ -85,8 +95,10 @@ Public Class ProgramScreen
 
     ''' <summary>The modal dialog open over the program, or Nothing.</summary>
     Public Function Dialog() As Form
-        Return Run(Function() Application.OpenForms.Cast(Of Form).LastOrDefault(
-                       Function(f) f IsNot Form AndAlso f.Visible AndAlso f.Modal))
+        Return Run(Function()
+                       mfrmSeen.UnionWith(Application.OpenForms.Cast(Of Form))
+                       Return Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f IsNot Form AndAlso f.Visible AndAlso f.Modal)
+                   End Function)
     End Function
 
     ''' <summary>Waits for the next dialog, reads its text, answers it and returns the text.</summary>
@@ -236,11 +248,32 @@ Public Class ProgramScreen
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        ' Closing moves the focus, and the form's rules may answer with a message: dismiss them all.
+        Interlocked.Increment(mintPending)
+        mctlUI.BeginInvoke(Sub()
+                               Try
+                                   Form.Dispose()
+                               Finally
+                                   Interlocked.Decrement(mintPending)
+                               End Try
+                           End Sub)
+        Dim dtmEnd As Date = Now.AddSeconds(20)
+        Do While mintPending > 0 AndAlso Now < dtmEnd
+            Run(Function()
+                    For Each dlg As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList
+                        dlg.DialogResult = DialogResult.Cancel
+                    Next
+                    Return True
+                End Function)
+            Thread.Sleep(50)
+        Loop
+        mexcUI = Nothing
         Run(Function()
-                For Each dlg As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList
-                    dlg.DialogResult = DialogResult.Cancel
+                mfrmSeen.UnionWith({ModMT1208_Main.gobjPassWord, ModMT1208_Main.gFrmMs_Get, ModMT1208_Main.gobjFrm郵便})
+                For Each frm As Form In mfrmSeen
+                    frm.Dispose()
                 Next
-                Form.Dispose()
+                mfrmSeen.Clear()
                 clsCommDB.clsCommDB.mcnDB.Close()
                 Return True
             End Function)
