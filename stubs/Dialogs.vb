@@ -61,7 +61,7 @@ Namespace frmMs_Get
         Public mstrOutNM As String = ""
         Public mstrOutNM2 As String = ""
 
-        Protected ReadOnly lstRows As New ListBox With {.Name = "lstRows", .Dock = DockStyle.Fill}
+        Private ReadOnly lstRows As New ListBox With {.Name = "lstRows", .Dock = DockStyle.Fill}
         Private ReadOnly pnlCond As New Panel With {.Dock = DockStyle.Top, .Height = 56}
         Private ReadOnly lblCond(1) As Label
         Private ReadOnly txtCond(1) As TextBox

@@ -96,7 +96,8 @@ Namespace NnsTextBox
         ' LostFocus handlers.
         Protected Overrides Sub OnLeave(ByVal e As EventArgs)
             mblnLeft = True
-            ' A box that already gave the real focus to a dialog gets no LostFocus: once the move is over.
+            ' A box that already gave the real focus to a message box gets it back on Windows, then is
+            ' left; Mono gives it no LostFocus, so it is left here once the move is over.
             If Not Focused AndAlso IsHandleCreated Then BeginInvoke(New MethodInvoker(Sub() OnLostFocus(e)))
         End Sub
 

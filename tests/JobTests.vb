@@ -56,10 +56,11 @@ Public Class JobTests
             ProgramScreen.Supplier(2002, "変更前商事")
             s.Enter("txtCD", "2002")
             s.Type("txtNM", "変更後商事")
+            s.Type("txtSI9", "099-1")
             s.Key(Keys.F12)
             Assert.Equal("変更登録します。よろしいですか？", s.Answer(DialogResult.Yes))
             Assert.Equal("仕入先番号 : 2002 を変更登録しました。", s.PanelMessage())
-            Assert.Equal("変更後商事", ProgramScreen.Sql("SELECT nm FROM siire WHERE kaisya = 1 AND cd = 2002").Rows(0)(0))
+            Assert.Equal({"変更後商事", "099-1"}, ProgramScreen.Sql("SELECT nm, tel FROM siire WHERE kaisya = 1 AND cd = 2002").Rows(0).ItemArray)
         End Using
     End Sub
 
