@@ -30,9 +30,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub Job03_RegisterInsertsTheNewSupplier()
-        Using s As New ProgramScreen
-            ProgramScreen.Supplier(2001)
-            s.Enter("txtCD", "2001")
+        Using s As ProgramScreen = ProgramScreen.NewEntry(2001)
             Assert.Equal("新規登録", s.Mode())
             Assert.Equal({"2001", " 自仕入先　", "1"}, {s.Text("txtCYOUAICD"), s.Text("lblCYOUAINM"), s.Text("txtSI22")})
             s.Type("txtNM", "やまだ")
@@ -165,9 +163,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub Job12_PostalCodeFillsTheAddress()
-        Using s As New ProgramScreen
-            ProgramScreen.Supplier(2004)
-            s.Enter("txtCD", "2004")
+        Using s As ProgramScreen = ProgramScreen.NewEntry(2004)
             s.Enter("txtSI6", "1000001")
             Assert.Equal({"100-0001", "東京都千代田区", "千代田"}, {s.Text("txtSI6"), s.Text("txtSI7"), s.Text("txtSI8")})
             ' Home on the postal code opens the postal search.
@@ -196,9 +192,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub Job14_SettlementPartner()
-        Using s As New ProgramScreen
-            ProgramScreen.Supplier(2006)
-            s.Enter("txtCD", "2006")
+        Using s As ProgramScreen = ProgramScreen.NewEntry(2006)
             s.Enter("txtCYOUAICD", "0")
             Assert.Equal({"2006", " 自仕入先　"}, {s.Text("txtCYOUAICD"), s.Text("lblCYOUAINM")})
             s.Enter("txtCYOUAICD", "1001")
@@ -212,9 +206,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub Job15_TypingANameFillsItsReading()
-        Using s As New ProgramScreen
-            ProgramScreen.Supplier(2007)
-            s.Enter("txtCD", "2007")
+        Using s As ProgramScreen = ProgramScreen.NewEntry(2007)
             s.Type("txtNM", "やまだ")
             Assert.Equal("ﾔﾏﾀﾞ", s.Text("txtKANA"))
             s.Type("txtNM", "")
@@ -227,9 +219,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub Job16_InputRulesRefuseAndFormat()
-        Using s As New ProgramScreen
-            ProgramScreen.Supplier(2008)
-            s.Enter("txtCD", "2008")
+        Using s As ProgramScreen = ProgramScreen.NewEntry(2008)
             s.Enter("txtSI15", "32")
             Assert.Equal(" 入力は 1-31,と　99　です。", s.Answer())
             Assert.Equal("txtSI15", s.Focused().Name)
@@ -258,9 +248,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub Job18_KeysMoveTheFocusAndShowTheSecondRow()
-        Using s As New ProgramScreen
-            ProgramScreen.Supplier(2009)
-            s.Enter("txtCD", "2009")
+        Using s As ProgramScreen = ProgramScreen.NewEntry(2009)
             Assert.Equal("txtNM", s.Focused().Name)
             s.Key(Keys.Down)
             Assert.Equal("txtKANA", s.Focused().Name)

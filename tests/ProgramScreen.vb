@@ -243,6 +243,14 @@ Public Class ProgramScreen
         If strName IsNot Nothing Then Exec("INSERT INTO siire (kaisya, cd, nm, cyouai) VALUES (1, @p0, @p1, @p0)", intCode, strName)
     End Sub
 
+    ''' <summary>A fresh start, then a new registration of intCode, with the cursor in the name box.</summary>
+    Public Shared Function NewEntry(ByVal intCode As Integer) As ProgramScreen
+        Dim s As New ProgramScreen
+        Supplier(intCode)
+        s.Enter("txtCD", CStr(intCode))
+        Return s
+    End Function
+
     Public Shared Sub Exec(ByVal strSQL As String, ByVal ParamArray objValues() As Object)
         clsCommDB.clsCommDB.Execute(strSQL, objValues)
     End Sub

@@ -2,14 +2,6 @@
 <Collection("screen")>
 Public Class RuleTests
 
-    ''' <summary>A new registration of intCode, with the cursor in the name box.</summary>
-    Private Shared Function NewEntry(ByVal intCode As Integer) As ProgramScreen
-        Dim s As New ProgramScreen
-        ProgramScreen.Supplier(intCode)
-        s.Enter("txtCD", CStr(intCode))
-        Return s
-    End Function
-
     <Fact>
     Public Sub UnknownStaffAtStartIsAskedFor()
         Using s As New ProgramScreen(Sub() ModMT1208_Main.glngIni担当者 = 999)
@@ -21,7 +13,7 @@ Public Class RuleTests
 
     <Fact>
     Public Sub PaymentDaysUpTo31And99Pass()
-        Using s As ProgramScreen = NewEntry(2020)
+        Using s As ProgramScreen = ProgramScreen.NewEntry(2020)
             s.Enter("txtSI16", "31")
             s.Enter("txtSI17", "99")
             Assert.Null(s.Dialog())
@@ -31,7 +23,7 @@ Public Class RuleTests
 
     <Fact>
     Public Sub LeftBoxesAreFormatted()
-        Using s As ProgramScreen = NewEntry(2021)
+        Using s As ProgramScreen = ProgramScreen.NewEntry(2021)
             s.Enter("txtSI26", "42")
             s.Enter("txtSI28", "7")
             s.Enter("txtSI30", "123")
@@ -62,7 +54,7 @@ Public Class RuleTests
 
     <Fact>
     Public Sub F12WarnsOfACodeRegisteredOrDeletedMeanwhile()
-        Using s As ProgramScreen = NewEntry(2022)
+        Using s As ProgramScreen = ProgramScreen.NewEntry(2022)
             ProgramScreen.Supplier(2022, "先に登録")
             s.Key(Keys.F12)
             s.Answer(DialogResult.Yes)
@@ -81,7 +73,7 @@ Public Class RuleTests
 
     <Fact>
     Public Sub PostalCodeOfFewerThanSixDigitsIsRefused()
-        Using s As ProgramScreen = NewEntry(2023)
+        Using s As ProgramScreen = ProgramScreen.NewEntry(2023)
             s.Enter("txtSI6", "12345")
             Assert.Equal("郵便番号は６桁以上です。", s.Answer())
             Assert.Equal({"txtSI6", ""}, {s.Focused().Name, s.Text("txtSI7")})
@@ -90,7 +82,7 @@ Public Class RuleTests
 
     <Fact>
     Public Sub UnknownSettlementPartnerIsRefused()
-        Using s As ProgramScreen = NewEntry(2024)
+        Using s As ProgramScreen = ProgramScreen.NewEntry(2024)
             ProgramScreen.Supplier(9998)
             s.Enter("txtCYOUAICD", "9998")
             Assert.Equal("この帳合先は、登録されていません。", s.Answer())
