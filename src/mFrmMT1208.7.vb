@@ -141,6 +141,8 @@ Partial Public Class mFrmMT1208
     Private Sub txtCYOUAICD_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtCYOUAICD.LostFocus
         '自場所なら仕入先名を表示
 
+        ' F3 has cleared the screen: there is no supplier to compare with.
+        If Trim(txtCD.Text) = "" Then Exit Sub
         If Trim(txtCYOUAICD.Text) = "" Then txtCYOUAICD.Text = "0"
 
         Dim nCYOUAICD As Integer
@@ -228,6 +230,7 @@ Partial Public Class mFrmMT1208
         gobjSiire.mbln有効(2) = True
         mbln有効(2) = True
 
+        lblCYOUAINM.Visible = False
         For cur = 3 To mintMax_項目
             gobjSiire.mbln有効(cur) = False
             mbln有効(cur) = False
@@ -242,7 +245,6 @@ Partial Public Class mFrmMT1208
             If cntlbl2(cur) Is Nothing = False Then
                 cntlbl2(cur).Visible = False
             End If
-            lblCYOUAINM.Visible = False
             ' A level of 0 or less keeps the field hidden for everyone.
             If mudt項目Data(cur).mintLevel > 0 Then
                 ' Passing either the terminal check or the staff check is enough. With field level

@@ -29,7 +29,17 @@ Namespace NnsTextBox
         Public Property NnsMsg As String = ""
         Public Property NnsFormat As String = ""
         Public Property NnsMaxByte As Integer
-        Public Property NnsExitCheck As Boolean = True
+        ' False leaves only the box's next exit unchecked; the box's error stands through that exit
+        ' (the form's LostFocus handlers skip a box in error), then is cleared.
+        Public Property NnsExitCheck As Boolean
+            Get
+                Return mblnExitCheck
+            End Get
+            Set(ByVal value As Boolean)
+                mblnExitCheck = value
+                If Not value Then NnsErrValueSh = False
+            End Set
+        End Property
         Public Property NnsNextFocus As Boolean = True
         Public Property NnsSelAll As Boolean
         Public Property NnsDecimal As Integer
@@ -45,8 +55,18 @@ Namespace NnsTextBox
         Private Shared ReadOnly SJIS As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
         Private mstrBefore As String = ""
         Private mblnLeft As Boolean
-        ' The refused box that takes the focus back; a box passed through on the way is not left.
+        Private mblnExitCheck As Boolean = True
+        ' The refused box that takes the focus back, and the box whose exit (Leave, check, LostFocus)
+        ' is under way: a box passed through meanwhile gets no Leave, no check and no LostFocus.
         Private Shared mtxtReturning As NnsTextBox
+        Private Shared mtxtExiting As NnsTextBox
+
+        Private ReadOnly Property PassedThrough As Boolean
+            Get
+                Return (mtxtReturning IsNot Nothing AndAlso mtxtReturning IsNot Me) OrElse
+                       (mtxtExiting IsNot Nothing AndAlso mtxtExiting IsNot Me)
+            End Get
+        End Property
 
         Private ReadOnly Property IsText As Boolean
             Get
@@ -59,6 +79,8 @@ Namespace NnsTextBox
                 Dim blnRefuse As Boolean =
                     (NnsOnlyChar <> "" AndAlso NnsOnlyChar.IndexOf(e.KeyChar) < 0) OrElse
                     (e.KeyChar = "-"c AndAlso Not IsText AndAlso Not Nnsﾏｲﾅｽ) OrElse
+                    (Not IsText AndAlso Not (e.KeyChar >= "0"c AndAlso e.KeyChar <= "9"c) AndAlso e.KeyChar <> "."c AndAlso
+                     e.KeyChar <> "-"c AndAlso Not (NnsMode = USE_MODE.DACY AndAlso e.KeyChar = "/"c)) OrElse
                     (NnsMaxByte > 0 AndAlso SJIS.GetByteCount(Text) - SJIS.GetByteCount(SelectedText) + SJIS.GetByteCount(e.KeyChar.ToString) > NnsMaxByte)
                 If blnRefuse Then e.Handled = True
             End If
@@ -83,10 +105,20 @@ Namespace NnsTextBox
             Dim strBefore As String = mstrBefore
             mstrBefore = Text
             If Not Focused Then Exit Sub
+            ' The text typed in is what stands between the parts of the old text that stayed.
+            Dim intHead As Integer = 0
+            Do While intHead < Math.Min(Text.Length, strBefore.Length) AndAlso Text(intHead) = strBefore(intHead)
+                intHead += 1
+            Loop
+            Dim intTail As Integer = 0
+            Do While intTail < Math.Min(Text.Length, strBefore.Length) - intHead AndAlso
+                     Text(Text.Length - 1 - intTail) = strBefore(strBefore.Length - 1 - intTail)
+                intTail += 1
+            Loop
             If Text = "" Then
                 RaiseEvent NnsFurigana("")
-            ElseIf Text.Length > strBefore.Length AndAlso Text.StartsWith(strBefore) Then
-                RaiseEvent NnsFurigana(StrConv(Text.Substring(strBefore.Length), VbStrConv.Katakana))
+            ElseIf Text.Length > intHead + intTail Then
+                RaiseEvent NnsFurigana(StrConv(Text.Substring(intHead, Text.Length - intHead - intTail), VbStrConv.Katakana))
             End If
         End Sub
 
@@ -95,6 +127,7 @@ Namespace NnsTextBox
         ' until LostFocus, when it is. The check follows the form's Leave handlers and precedes its
         ' LostFocus handlers.
         Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+            If PassedThrough Then Exit Sub
             mblnLeft = True
             ' A box that already gave the real focus to a message box gets it back on Windows, then is
             ' left; Mono gives it no LostFocus, so it is left here once the move is over.
@@ -102,14 +135,24 @@ Namespace NnsTextBox
         End Sub
 
         Protected Overrides Sub OnLostFocus(ByVal e As EventArgs)
-            If mblnLeft AndAlso Not Focused Then
+            If PassedThrough Then
                 mblnLeft = False
-                If mtxtReturning Is Nothing OrElse mtxtReturning Is Me Then
-                    MyBase.OnLeave(e)
-                    If NnsExitCheck Then subExitCheck()
-                End If
+                Exit Sub
             End If
-            MyBase.OnLostFocus(e)
+            Dim txtOuter As NnsTextBox = mtxtExiting
+            mtxtExiting = Me
+            Try
+                Dim blnUnchecked As Boolean = False
+                If mblnLeft AndAlso Not Focused Then
+                    mblnLeft = False
+                    MyBase.OnLeave(e)
+                    If mblnExitCheck Then subExitCheck() Else blnUnchecked = True
+                End If
+                MyBase.OnLostFocus(e)
+                If blnUnchecked Then mblnExitCheck = True : NnsErrValue = False
+            Finally
+                mtxtExiting = txtOuter
+            End Try
         End Sub
 
         Private Sub subExitCheck()

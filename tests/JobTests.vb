@@ -13,6 +13,7 @@ Public Class JobTests
             ' Placed where the screen definition puts them.
             Assert.Equal(New Point(161, 209), s.Run(Function() s.Box("txtSI6").Location))
             Assert.Equal(New Point(8, 209), s.Run(Function() s.Form.Controls("lblSI6").Location))
+            Assert.Equal("発注方法:", s.Text("lblSI36"))
             Assert.True(s.Shown("txtSI65"))
             Assert.Equal("フリー", s.Mode())
         End Using
@@ -100,7 +101,7 @@ Public Class JobTests
     Public Sub Job07_F1ClosesTheProgram()
         Using s As New ProgramScreen
             s.Key(Keys.F1)
-            Assert.False(s.Run(Function() s.Form.Visible))
+            Assert.True(s.Run(Function() s.Ended))
         End Using
     End Sub
 
@@ -193,14 +194,16 @@ Public Class JobTests
     <Fact>
     Public Sub Job14_SettlementPartner()
         Using s As ProgramScreen = ProgramScreen.NewEntry(2006)
+            ProgramScreen.Supplier(2010, "南北物産")
             s.Enter("txtCYOUAICD", "0")
             Assert.Equal({"2006", " 自仕入先　"}, {s.Text("txtCYOUAICD"), s.Text("lblCYOUAINM")})
             s.Enter("txtCYOUAICD", "1001")
             Assert.Equal("東西商事", s.Text("lblCYOUAINM"))
             s.Type("txtCYOUAICD", "")
             s.Key(Keys.Home)
-            s.Pick("1001")
-            Assert.Equal({"1001", "東西商事"}, {s.Text("txtCYOUAICD"), s.Text("lblCYOUAINM")})
+            s.Pick("2010")
+            Assert.Equal({"2010", "南北物産"}, {s.Text("txtCYOUAICD"), s.Text("lblCYOUAINM")})
+            Assert.True(s.Shown("lblCYOUAINM"))
         End Using
     End Sub
 
@@ -238,7 +241,7 @@ Public Class JobTests
 
     <Fact>
     Public Sub Job17_FieldsAboveTheStaffLevelStayHidden()
-        Using s As New ProgramScreen(Sub() ModMT1208_Main.glngIni担当者 = 102)
+        Using s As New ProgramScreen("TANTO=102")
             Assert.Equal("佐藤 花子", s.Header(9))
             Assert.False(s.Shown("txtSI26"))
             Assert.False(s.Shown("lblSI26"))

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports System.Threading
 
 ''' <summary>
-''' Starts the program as Sub Main does and plays its user: the program runs on a UI thread of
+''' Starts the program through Sub Main and plays its user: the program runs on a UI thread of
 ''' its own, and the test thread types, moves the focus, presses keys through the form's own key
 ''' handling and answers the modal dialogs, reading what the screen shows.
 ''' </summary>
@@ -18,6 +18,8 @@ Public Class ProgramScreen
     Private Shared ReadOnly mfrmSeen As New HashSet(Of Form)
 
     Public ReadOnly Form As mFrmMT1208
+    ''' <summary>Sub Main has returned: the program has ended.</summary>
+    Public Ended As Boolean
 
     Shared Sub New()
         ' The UI thread touches no shared field of this class while its initializer runs.
@@ -29,7 +31,10 @@ Public Class ProgramScreen
                                     AddHandler Application.ThreadException, Sub(o, e) mexcUI = e.Exception
                                     AddHandler Application.Idle, Sub() Interlocked.Increment(mintIdle)
                                     evtReady.Set()
-                                    Application.Run()
+                                    ' The loop ends with each run of Sub Main's: it starts again.
+                                    Do
+                                        Application.Run()
+                                    Loop
                                 End Sub) With {.IsBackground = True}
         thrUI.SetApartmentState(ApartmentState.STA)
         thrUI.Start()
@@ -37,20 +42,31 @@ Public Class ProgramScreen
         mctlUI = ctlUI
     End Sub
 
-    ''' <summary>A fresh start of the program, with its settings changed by <paramref name="setUp"/>.</summary>
-    Public Sub New(Optional ByVal setUp As Action = Nothing)
-        Form = Run(Function()
-                       ModMT1208_Main.sub初期処理()
-                       ' What a new process starts with.
-                       ModMT1208_Main.gintLastNns = 0
-                       NnsTextBox.NnsTextBox.NnsErrValueSh = False
-                       If setUp IsNot Nothing Then setUp()
-                       Return New mFrmMT1208
-                   End Function)
-        Act(Sub()
-                Form.Show()
-                Application.DoEvents()
-            End Sub)
+    ''' <summary>A fresh start of the program through Sub Main, with one line of its settings file
+    ''' replaced by <paramref name="strSetting"/> (KEY=value) while it starts.</summary>
+    Public Sub New(Optional ByVal strSetting As String = Nothing)
+        Dim strIni As String = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(ModMT1208_Main).Assembly.Location), "INI", "MT1208.ini")
+        Dim bytIni() As Byte = IO.File.ReadAllBytes(strIni)
+        If strSetting IsNot Nothing Then
+            Dim strKey As String = strSetting.Split("="c)(0) & "="
+            IO.File.WriteAllLines(strIni, IO.File.ReadAllLines(strIni).Select(Function(l) If(l.StartsWith(strKey), strSetting, l)))
+        End If
+        Try
+            Act(Sub()
+                    ' What a new process starts with.
+                    ModMT1208_Main.gintLastNns = 0
+                    NnsTextBox.NnsTextBox.NnsErrValueSh = False
+                    ModMT1208_Main.gstrName = Nothing
+                    ModMT1208_Main.gobjTanto = Nothing
+                    mctlUI.BeginInvoke(Sub()
+                                           ModMT1208_Main.Main()
+                                           Ended = True
+                                       End Sub)
+                End Sub)
+            Form = Run(Function() Application.OpenForms.OfType(Of mFrmMT1208).Last)
+        Finally
+            IO.File.WriteAllBytes(strIni, bytIni)
+        End Try
     End Sub
 
     Public Shared Function Run(Of T)(ByVal f As Func(Of T)) As T
@@ -209,7 +225,21 @@ Public Class ProgramScreen
                                          End Sub)
     End Function
 
-    Private Shared Sub Raise(ByVal ctl As Control, ByVal strMethod As String, ByVal e As KeyEventArgs)
+    ''' <summary>Clicks into the box and types its characters one by one on the keyboard.</summary>
+    Public Sub TypeKeys(ByVal strName As String, ByVal strChars As String)
+        Dim txt As TextBox = Box(strName)
+        Act(Sub()
+                txt.Focus()
+                txt.SelectAll()
+                For Each c As Char In strChars
+                    Dim e As New KeyPressEventArgs(c)
+                    Raise(txt, "OnKeyPress", e)
+                    If Not e.Handled Then txt.SelectedText = c
+                Next
+            End Sub)
+    End Sub
+
+    Private Shared Sub Raise(ByVal ctl As Control, ByVal strMethod As String, ByVal e As EventArgs)
         GetType(Control).GetMethod(strMethod, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, {e})
     End Sub
 

@@ -4,7 +4,7 @@ Public Class RuleTests
 
     <Fact>
     Public Sub UnknownStaffAtStartIsAskedFor()
-        Using s As New ProgramScreen(Sub() ModMT1208_Main.glngIni担当者 = 999)
+        Using s As New ProgramScreen("TANTO=999")
             Assert.Equal("担当者未登録", s.Header(9))
             s.Pick("101")
             Assert.Equal({"101", "山田 太郎"}, {s.Header(8), s.Header(9)})
@@ -12,8 +12,19 @@ Public Class RuleTests
     End Sub
 
     <Fact>
-    Public Sub PaymentDaysUpTo31And99Pass()
-        Using s As ProgramScreen = ProgramScreen.NewEntry(2020)
+    Public Sub PaymentDaysTakeDigitsUpTo31And99()
+        Using s As New ProgramScreen
+            ProgramScreen.Supplier(2020, "締日商事")
+            s.Enter("txtCD", "2020")
+            s.TypeKeys("txtSI15", "1a")
+            Assert.Equal("1", s.Text("txtSI15"))
+            ' A refused day stays refused: F12 says so again and writes nothing.
+            s.Enter("txtSI15", "32")
+            Assert.Equal(" 入力は 1-31,と　99　です。", s.Answer())
+            s.Key(Keys.F12)
+            Assert.Equal(" 入力は 1-31,と　99　です。", s.Answer())
+            Assert.Equal(0, ProgramScreen.Sql("SELECT sime1 FROM siire WHERE kaisya = 1 AND cd = 2020").Rows(0)(0))
+            s.Enter("txtSI15", "31")
             s.Enter("txtSI16", "31")
             s.Enter("txtSI17", "99")
             Assert.Null(s.Dialog())
@@ -34,6 +45,23 @@ Public Class RuleTests
     End Sub
 
     <Fact>
+    Public Sub F3ReadiesTheScreenForTheNextEntry()
+        Using s As New ProgramScreen
+            s.Key(Keys.Enter)
+            Assert.Equal("入力は 1-999999 です。", s.Answer())
+            s.Key(Keys.F3)
+            s.Enter("txtCD", "1001")
+            Assert.Equal({"変更", "東西商事"}, {s.Mode(), s.Text("txtNM")})
+            ' The name box, left holding 0, is typed over: the reading is that of the new name.
+            s.Key(Keys.F3)
+            ProgramScreen.Supplier(2025)
+            s.Enter("txtCD", "2025")
+            s.Type("txtNM", "なんぼく")
+            Assert.Equal("ﾅﾝﾎﾞｸ", s.Text("txtKANA"))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CodesAreRefusedWhereTheModeForbidsThem()
         Using s As New ProgramScreen
             s.Enter("txtCD", "1001")
@@ -44,7 +72,9 @@ Public Class RuleTests
             Assert.Equal({"1001 は登録済みです。", "", "新規登録"}, {s.Text("lbl2CD"), s.Text("txtCD"), s.Mode()})
             ProgramScreen.Supplier(9999)
             For Each k As Keys In {Keys.F7, Keys.F8}
+                ' The mode key refocuses the form's remembered field, leaving the blank code box.
                 s.Key(k)
+                Assert.Equal("入力は 1-999999 です。", s.Answer())
                 s.Enter("txtCD", "9999")
                 Assert.Equal("仕入先は未登録です。", s.Answer())
                 Assert.Equal("9999 は未登録です。", s.Text("lbl2CD"))
@@ -87,6 +117,9 @@ Public Class RuleTests
             s.Enter("txtCYOUAICD", "9998")
             Assert.Equal("この帳合先は、登録されていません。", s.Answer())
             Assert.Equal({"txtCYOUAICD", ""}, {s.Focused().Name, s.Text("lblCYOUAINM")})
+            s.Key(Keys.F3)
+            Assert.Equal({"", "フリー"}, {s.Text("txtCD"), s.Mode()})
+            Assert.True(s.Run(Function() s.Form.Visible))
         End Using
     End Sub
 
