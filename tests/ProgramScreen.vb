@@ -286,25 +286,31 @@ Public Class ProgramScreen
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        ' Closing moves the focus, and the form's rules may answer with a message: dismiss them all.
-        Interlocked.Increment(mintPending)
-        mctlUI.BeginInvoke(Sub()
-                               Try
-                                   Form.Dispose()
-                               Finally
-                                   Interlocked.Decrement(mintPending)
-                               End Try
-                           End Sub)
+        ' Messages left open are dismissed first, so that the form closes in Sub Main's own loop and
+        ' ends it. Closing moves the focus, and the form's rules may answer with a message: dismiss
+        ' them all.
         Dim dtmEnd As Date = Now.AddSeconds(20)
-        Do While mintPending > 0 AndAlso Now < dtmEnd
-            Run(Function()
-                    For Each dlg As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList
-                        dlg.DialogResult = DialogResult.Cancel
-                    Next
-                    Return True
-                End Function)
-            Thread.Sleep(50)
-        Loop
+        For Each blnClose As Boolean In {False, True}
+            If blnClose Then
+                Interlocked.Increment(mintPending)
+                mctlUI.BeginInvoke(Sub()
+                                       Try
+                                           Form.Dispose()
+                                       Finally
+                                           Interlocked.Decrement(mintPending)
+                                       End Try
+                                   End Sub)
+            End If
+            Do While mintPending > 0 AndAlso Now < dtmEnd
+                Run(Function()
+                        For Each dlg As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList
+                            dlg.DialogResult = DialogResult.Cancel
+                        Next
+                        Return True
+                    End Function)
+                Thread.Sleep(50)
+            Loop
+        Next
         mexcUI = Nothing
         Run(Function()
                 mfrmSeen.UnionWith({ModMT1208_Main.gobjPassWord, ModMT1208_Main.gFrmMs_Get, ModMT1208_Main.gobjFrm郵便})
