@@ -184,13 +184,19 @@ Public Class ProgramScreen
                    End Function)
     End Function
 
-    ''' <summary>Clicks into the box and types over what it holds.</summary>
-    Public Sub Type(ByVal strName As String, ByVal strText As String)
+    ''' <summary>Clicks into the box and types over what it holds; with <paramref name="blnKeys"/>,
+    ''' character by character through the box's key handling, as on the keyboard.</summary>
+    Public Sub Type(ByVal strName As String, ByVal strText As String, Optional ByVal blnKeys As Boolean = False)
         Dim txt As TextBox = Box(strName)
         Act(Sub()
                 txt.Focus()
                 txt.SelectAll()
-                txt.SelectedText = strText
+                If Not blnKeys Then txt.SelectedText = strText : Exit Sub
+                For Each c As Char In strText
+                    Dim e As New KeyPressEventArgs(c)
+                    Raise(txt, "OnKeyPress", e)
+                    If Not e.Handled Then txt.SelectedText = c
+                Next
             End Sub)
     End Sub
 
@@ -224,20 +230,6 @@ Public Class ProgramScreen
                                              CType(dlg.Controls.Find("btnOK", True)(0), Button).PerformClick()
                                          End Sub)
     End Function
-
-    ''' <summary>Clicks into the box and types its characters one by one on the keyboard.</summary>
-    Public Sub TypeKeys(ByVal strName As String, ByVal strChars As String)
-        Dim txt As TextBox = Box(strName)
-        Act(Sub()
-                txt.Focus()
-                txt.SelectAll()
-                For Each c As Char In strChars
-                    Dim e As New KeyPressEventArgs(c)
-                    Raise(txt, "OnKeyPress", e)
-                    If Not e.Handled Then txt.SelectedText = c
-                Next
-            End Sub)
-    End Sub
 
     Private Shared Sub Raise(ByVal ctl As Control, ByVal strMethod As String, ByVal e As EventArgs)
         GetType(Control).GetMethod(strMethod, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ctl, {e})

@@ -16,7 +16,7 @@ Public Class RuleTests
         Using s As New ProgramScreen
             ProgramScreen.Supplier(2020, "締日商事")
             s.Enter("txtCD", "2020")
-            s.TypeKeys("txtSI15", "1a")
+            s.Type("txtSI15", "1a", blnKeys:=True)
             Assert.Equal("1", s.Text("txtSI15"))
             ' A refused day stays refused: F12 says so again and writes nothing.
             s.Enter("txtSI15", "32")
