@@ -40,7 +40,7 @@ Partial Class FrmMT1208_設定
         Me.CntHP.Size = New System.Drawing.Size(800, 80)
         Me.CntHP.TabIndex = 1
         '
-        'FrmMT1214_設定
+        'FrmMT1208_設定
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -48,10 +48,10 @@ Partial Class FrmMT1208_設定
         Me.Controls.Add(Me.CntHP)
         Me.Controls.Add(Me.CntFP)
         Me.KeyPreview = True
-        Me.Name = "FrmMT1214_設定"
+        Me.Name = "FrmMT1208_設定"
         Me.SizeGripStyle = System.Windows.Forms.SizeGripStyle.Hide
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "FrmMT1214_設定"
+        Me.Text = "FrmMT1208_設定"
         Me.ResumeLayout(False)
 
     End Sub

@@ -440,10 +440,10 @@ Partial Public Class mFrmMT1208
 
             ' Items 15 to 20 are the payment days.
             Case 15, 16, 17, 18, 19, 20 '支払日
-                ' Any value below 32 passes, as does 99: 31 and 99 pass, 32 fails, and 0 also
-                ' passes. CInt rounds, so "31.6" becomes 32 and fails, and non-numeric text
-                ' throws.
-                If CInt(NnsTxt.Text) < 32 Or CInt(NnsTxt.Text) = 99 Then
+                ' Any value from 0 to 31 passes, as does 99: 31 and 99 pass, 32 and -1 fail, and 0
+                ' (a blank box) also passes. CInt rounds, so "31.6" becomes 32 and fails, and
+                ' non-numeric text throws.
+                If (CInt(NnsTxt.Text) >= 0 And CInt(NnsTxt.Text) < 32) Or CInt(NnsTxt.Text) = 99 Then
                     mblnMsgErrFlag = False
                 Else
                     MsgBox(" 入力は 1-31,と　99　です。")
@@ -482,9 +482,9 @@ Partial Public Class mFrmMT1208
 
             Case 30
                 If txtSI30.Text = "" Then txtSI30.Text = "0"
-                ' The value is padded to ten digits, so 123 becomes "0000000123". CInt throws
-                ' OverflowException above 2,147,483,647, so larger ten-digit values fail.
-                txtSI30.Text = Format(CInt(txtSI30.Text), "0000000000")
+                ' The value is padded to ten digits, so 123 becomes "0000000123". CLng takes every
+                ' ten-digit value.
+                txtSI30.Text = Format(CLng(txtSI30.Text), "0000000000")
 
             Case 38
                 If txtSI38.Text = "" Then txtSI38.Text = "0"

@@ -474,7 +474,7 @@ Partial Public Class mFrmMT1208
             Case 1
                 '「1」：新規登録
                 Me.BackColor = gcolB新規
-                lbl処理区分.ForeColor = gcolF変更
+                lbl処理区分.ForeColor = gcolF新規
                 lbl処理区分.Text = gstr新規処理
             Case 2
                 '「2」：変更

@@ -154,7 +154,7 @@ Partial Public Class mFrmMT1208
             mblnERR_On = False
             Me.txtCD.Enabled = False
             subFkey_Function()
-            Me.txtCD.Focus()
+            Me.txtNM.Focus()
             CntFP.mcntFPstrMsg = ""
             CntFP.cntsubFP_Disp(5)
             mintSIIRE = intSIIRE

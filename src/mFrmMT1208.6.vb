@@ -101,12 +101,12 @@ Partial Public Class mFrmMT1208
 
 
         '数字未入力時に０をセットする
-        For i = 3 To 56
+        For i = 3 To mintMax_項目
 
             Select Case i
-                ' Text fields are left as they are. Every other index from 3 to 56 becomes "0", so
-                ' the CInt/CDec conversions at registration do not fail on an empty box. Indexes
-                ' above 56 are not defaulted here.
+                ' Text fields are left as they are. Every other index from 3 to mintMax_項目
+                ' becomes "0", so the CInt/CDec conversions at registration do not fail on an empty
+                ' box.
                 Case 3, 4, 5, 6, 7, 8, 9, 10, 11, 25, 27, 31, 32
                     '文字項目 空白処理
                     If Me.cntTextBox(i).Text = "" Then Me.cntTextBox(i).Text = ""

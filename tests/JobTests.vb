@@ -36,13 +36,15 @@ Public Class JobTests
             Assert.Equal({"2001", " 自仕入先　", "1"}, {s.Text("txtCYOUAICD"), s.Text("lblCYOUAINM"), s.Text("txtSI22")})
             s.Type("txtNM", "やまだ")
             s.Type("txtSI9", "03-5555-6666")
+            ' A box emptied and not left is registered as 0.
+            s.Type("txtSI59", "")
             s.Key(Keys.F12)
             Assert.Equal("新規登録します。よろしいですか？", s.Answer(DialogResult.Yes))
             Assert.Equal("仕入先番号 : 2001 を新規登録しました。", s.PanelMessage())
             Assert.Equal("", s.Text("txtNM"))
             Dim row As DataRow = ProgramScreen.Sql("SELECT * FROM siire WHERE kaisya = 1 AND cd = 2001").Rows(0)
-            Assert.Equal({"やまだ", "ﾔﾏﾀﾞ", "03-5555-6666", "2001", "1", "101", "3", "MT1208"},
-                         {row("nm"), row("kana"), row("tel"), row("cyouai"), row("saito_hi"), row("tanto"), row("tnmtno"), row("pgmid")}.Select(Function(o) o.ToString))
+            Assert.Equal({"やまだ", "ﾔﾏﾀﾞ", "03-5555-6666", "2001", "1", "0", "101", "3", "MT1208"},
+                         {row("nm"), row("kana"), row("tel"), row("cyouai"), row("saito_hi"), row("site2"), row("tanto"), row("tnmtno"), row("pgmid")}.Select(Function(o) o.ToString))
             ' It comes back when its code is typed again.
             s.Enter("txtCD", "2001")
             Assert.Equal({"変更", "やまだ", "03-5555-6666"}, {s.Mode(), s.Text("txtNM"), s.Text("txtSI9")})
@@ -214,6 +216,10 @@ Public Class JobTests
             Assert.Equal("ﾔﾏﾀﾞ", s.Text("txtKANA"))
             s.Type("txtNM", "")
             Assert.Equal("", s.Text("txtKANA"))
+            ' The reading may be typed into the kana box itself.
+            s.Enter("txtKANA", "ﾔﾏﾀﾞ ﾀﾛｳ")
+            Assert.Null(s.Dialog())
+            Assert.Equal("ﾔﾏﾀﾞ ﾀﾛｳ", s.Text("txtKANA"))
             ' The account holder's reading is cut to 20 bytes.
             s.Type("txtSI31", "あいうえおかきくけこさしすせそたちつてとなにぬねの")
             Assert.Equal("ｱｲｳｴｵｶｷｸｹｺｻｼｽｾｿﾀﾁﾂﾃﾄ", s.Text("txtSI32"))

@@ -41,6 +41,9 @@ Public Class RuleTests
             s.Enter("txtSI38", "1234.5")
             Assert.Equal({"00042", "00007", "0000000123", "1,234.50"},
                          {s.Text("txtSI26"), s.Text("txtSI28"), s.Text("txtSI30"), s.Text("txtSI38")})
+            ' An account number may take all ten digits.
+            s.Enter("txtSI30", "9999999999")
+            Assert.Equal("9999999999", s.Text("txtSI30"))
         End Using
     End Sub
 
