@@ -53,7 +53,7 @@ Public Class FrmMT1208_設定
         Next
 
         '使用中のF Keyのみ表示
-        Call CntFP.cntsubFP_Disp(F終了)
+        Call CntFP.cntsubFP_Disp(1)
 
         ' Runs last, so the password prompt appears over the already drawn header and key panel.
         Call sub処理開始()

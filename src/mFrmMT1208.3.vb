@@ -296,8 +296,7 @@ Partial Public Class mFrmMT1208
             .mcntFPcolFColor(F設定) = System.Drawing.Color.Black
 
             .mcntFPintF_FUNC(F郵便) = False
-            ' Concatenation gives the label "F8", matching slot 20 = 12 + 8.
-            .mcntFPstrL_NAME(F郵便) = "F" & 8
+            .mcntFPstrL_NAME(F郵便) = "F8"
             .mcntFPstrB_NAME(F郵便) = "郵便登録"
             .mcntFPcolBColor(F郵便) = gcolB削除
             .mcntFPcolFColor(F郵便) = gcolF削除

@@ -38,15 +38,13 @@ Partial Public Class mFrmMT1208
         sub各項目定義変換処理(strItem, 10)
 
         strItem = Split(mXml画面定義.Xml仕入11, ",")
-        ' The function key constants double as slot numbers here and as Fkey indexes, so changing
-        ' F検索, F実行, F担当, F設定 or F郵便 also moves which definition row fills which slot.
-        sub各項目定義変換処理(strItem, F検索)
+        sub各項目定義変換処理(strItem, 11)
 
         strItem = Split(mXml画面定義.Xml仕入12, ",")
-        sub各項目定義変換処理(strItem, F実行)
+        sub各項目定義変換処理(strItem, 12)
 
         strItem = Split(mXml画面定義.Xml仕入13, ",")
-        sub各項目定義変換処理(strItem, F担当)
+        sub各項目定義変換処理(strItem, 13)
 
         strItem = Split(mXml画面定義.Xml仕入14, ",")
         sub各項目定義変換処理(strItem, 14)
@@ -56,7 +54,7 @@ Partial Public Class mFrmMT1208
         sub各項目定義変換処理(strItem, 16)
 
         strItem = Split(mXml画面定義.Xml仕入17, ",")
-        sub各項目定義変換処理(strItem, F設定)
+        sub各項目定義変換処理(strItem, 17)
 
         strItem = Split(mXml画面定義.Xml仕入18, ",")
         sub各項目定義変換処理(strItem, 18)
@@ -64,7 +62,7 @@ Partial Public Class mFrmMT1208
         strItem = Split(mXml画面定義.Xml仕入19, ",")
         sub各項目定義変換処理(strItem, 19)
         strItem = Split(mXml画面定義.Xml仕入20, ",")
-        sub各項目定義変換処理(strItem, F郵便)
+        sub各項目定義変換処理(strItem, 20)
         strItem = Split(mXml画面定義.Xml仕入21, ",")
         sub各項目定義変換処理(strItem, 21)
         strItem = Split(mXml画面定義.Xml仕入22, ",")

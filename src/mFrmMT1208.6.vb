@@ -40,9 +40,8 @@ Partial Public Class mFrmMT1208
                     Me.txtSI32.Text = (Me.txtSI32.Text & strFurigana)
 
                     Str修 = Me.txtSI32.Text
-                    ' The limit here is F郵便, which is 20 bytes, while the supplier-name kana is
-                    ' limited to 40.
-                    Me.txtSI32.Text = sub文字修正(Str修, F郵便)
+                    ' The holder name's kana is limited to 20 bytes, the supplier name's to 40.
+                    Me.txtSI32.Text = sub文字修正(Str修, 20)
                 Else
                     Me.txtSI32.Text = ""
                 End If
@@ -129,7 +128,7 @@ Partial Public Class mFrmMT1208
 
         If mint処理区分 = 1 Then    '検索
 
-            If gobjCommDB.FncGET_MSG(F検索, F検索) Then
+            If gobjCommDB.FncGET_MSG(11, 11) Then
 
                 strMSG = gobjCommDB.mstrMsg_1
 
@@ -137,7 +136,7 @@ Partial Public Class mFrmMT1208
 
         ElseIf mint処理区分 = 2 Then    '実行
 
-            If gobjCommDB.FncGET_MSG(F実行, F実行) Then
+            If gobjCommDB.FncGET_MSG(12, 12) Then
 
                 strMSG = gobjCommDB.mstrMsg_1
 
@@ -145,7 +144,7 @@ Partial Public Class mFrmMT1208
 
         ElseIf mint処理区分 = 3 Then    '担当
 
-            If gobjCommDB.FncGET_MSG(F担当, F担当) Then
+            If gobjCommDB.FncGET_MSG(13, 13) Then
 
                 strMSG = gobjCommDB.mstrMsg_1
 

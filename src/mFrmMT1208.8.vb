@@ -556,10 +556,8 @@ Partial Public Class mFrmMT1208
             .txtSI32.TabIndex = mudt項目Data(i).mintIndex
             .txtSI32.Tag = mudt項目Data(i).mintTag
             .txtSI32.TabStop = mudt項目Data(i).mintTabStop
-            ' The kana holder name takes its length from F郵便, so changing that value elsewhere
-            ' also changes this limit.
-            .txtSI32.MaxLength = F郵便
-            .txtSI32.NnsMaxByte = F郵便
+            .txtSI32.MaxLength = 20
+            .txtSI32.NnsMaxByte = 20
             ' KatakanaHalf opens the input method in half-width katakana for the kana reading of
             ' the holder name.
             .txtSI32.ImeMode = System.Windows.Forms.ImeMode.KatakanaHalf

@@ -259,7 +259,7 @@ Partial Class mFrmMT1208
         Me.txtNM.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtNM.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.txtNM.Location = New System.Drawing.Point(161, 143)
-        Me.txtNM.MaxLength = F郵便
+        Me.txtNM.MaxLength = 20
         Me.txtNM.Name = "txtNM"
         Me.txtNM.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.EisuKana
         Me.txtNM.NnsDecimal = 0
@@ -267,7 +267,7 @@ Partial Class mFrmMT1208
         Me.txtNM.NnsErrValue = False
         Me.txtNM.NnsExitCheck = True
         Me.txtNM.NnsFormat = ""
-        Me.txtNM.NnsMaxByte = F郵便
+        Me.txtNM.NnsMaxByte = 20
         Me.txtNM.NnsMaxValue = CType(9999, Decimal)
         Me.txtNM.NnsMinValue = CType(0, Decimal)
         Me.txtNM.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.EisuKana
@@ -338,7 +338,7 @@ Partial Class mFrmMT1208
         Me.txtSI5.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtSI5.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.txtSI5.Location = New System.Drawing.Point(161, 187)
-        Me.txtSI5.MaxLength = F郵便
+        Me.txtSI5.MaxLength = 20
         Me.txtSI5.Name = "txtSI5"
         Me.txtSI5.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.EisuKana
         Me.txtSI5.NnsDecimal = 0
@@ -346,7 +346,7 @@ Partial Class mFrmMT1208
         Me.txtSI5.NnsErrValue = False
         Me.txtSI5.NnsExitCheck = True
         Me.txtSI5.NnsFormat = ""
-        Me.txtSI5.NnsMaxByte = F郵便
+        Me.txtSI5.NnsMaxByte = 20
         Me.txtSI5.NnsMaxValue = CType(9999, Decimal)
         Me.txtSI5.NnsMinValue = CType(0, Decimal)
         Me.txtSI5.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.EisuKana
@@ -408,7 +408,7 @@ Partial Class mFrmMT1208
         Me.Label3.Name = "Label3"
         Me.Label3.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.Label3.Size = New System.Drawing.Size(152, 22)
-        Me.Label3.TabIndex = F検索
+        Me.Label3.TabIndex = 11
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Label3.Visible = False
         '
@@ -419,7 +419,7 @@ Partial Class mFrmMT1208
         Me.lblSI7.Location = New System.Drawing.Point(-3, 231)
         Me.lblSI7.Name = "lblSI7"
         Me.lblSI7.Size = New System.Drawing.Size(152, 22)
-        Me.lblSI7.TabIndex = F実行
+        Me.lblSI7.TabIndex = 12
         Me.lblSI7.Text = "住所1："
         Me.lblSI7.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.lblSI7.Visible = False
@@ -525,7 +525,7 @@ Partial Class mFrmMT1208
         Me.txtSI10.NnsSelAll = True
         Me.txtSI10.Nnsﾏｲﾅｽ = False
         Me.txtSI10.Size = New System.Drawing.Size(161, 22)
-        Me.txtSI10.TabIndex = F検索
+        Me.txtSI10.TabIndex = 11
         Me.txtSI10.Tag = "10"
         Me.txtSI10.Text = "ファックス"
         Me.txtSI10.Visible = False
@@ -565,7 +565,7 @@ Partial Class mFrmMT1208
         Me.txtSI11.NnsSelAll = True
         Me.txtSI11.Nnsﾏｲﾅｽ = False
         Me.txtSI11.Size = New System.Drawing.Size(324, 22)
-        Me.txtSI11.TabIndex = F実行
+        Me.txtSI11.TabIndex = 12
         Me.txtSI11.Tag = "11"
         Me.txtSI11.Text = "ﾒｰﾙ"
         Me.txtSI11.Visible = False
@@ -830,7 +830,7 @@ Partial Class mFrmMT1208
         Me.txtSI21.NnsExitCheck = True
         Me.txtSI21.NnsFormat = ""
         Me.txtSI21.NnsMaxByte = 2
-        Me.txtSI21.NnsMaxValue = CType(F実行, Decimal)
+        Me.txtSI21.NnsMaxValue = CType(12, Decimal)
         Me.txtSI21.NnsMinValue = CType(-1, Decimal)
         Me.txtSI21.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.NUMBER
         Me.txtSI21.NnsMsg = "入力は 1-12"
@@ -941,7 +941,7 @@ Partial Class mFrmMT1208
         Me.txtSI25.NnsErrValue = False
         Me.txtSI25.NnsExitCheck = True
         Me.txtSI25.NnsFormat = ""
-        Me.txtSI25.NnsMaxByte = F郵便
+        Me.txtSI25.NnsMaxByte = 20
         Me.txtSI25.NnsMaxValue = CType(9999, Decimal)
         Me.txtSI25.NnsMinValue = CType(0, Decimal)
         Me.txtSI25.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.EisuKana
@@ -978,7 +978,7 @@ Partial Class mFrmMT1208
         Me.txtSI26.NnsSelAll = True
         Me.txtSI26.Nnsﾏｲﾅｽ = False
         Me.txtSI26.Size = New System.Drawing.Size(53, 22)
-        Me.txtSI26.TabIndex = F担当
+        Me.txtSI26.TabIndex = 13
         Me.txtSI26.Tag = "26"
         Me.txtSI26.Text = "99999"
         Me.txtSI26.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
@@ -1061,7 +1061,7 @@ Partial Class mFrmMT1208
         Me.txtSI29.NnsSelAll = True
         Me.txtSI29.Nnsﾏｲﾅｽ = False
         Me.txtSI29.Size = New System.Drawing.Size(22, 22)
-        Me.txtSI29.TabIndex = F設定
+        Me.txtSI29.TabIndex = 17
         Me.txtSI29.Tag = "29"
         Me.txtSI29.Text = "9"
         Me.txtSI29.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -1136,7 +1136,7 @@ Partial Class mFrmMT1208
         Me.txtSI32.NnsErrValue = False
         Me.txtSI32.NnsExitCheck = True
         Me.txtSI32.NnsFormat = ""
-        Me.txtSI32.NnsMaxByte = F郵便
+        Me.txtSI32.NnsMaxByte = 20
         Me.txtSI32.NnsMaxValue = CType(999999, Decimal)
         Me.txtSI32.NnsMinValue = CType(0, Decimal)
         Me.txtSI32.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.EisuKana
@@ -1146,7 +1146,7 @@ Partial Class mFrmMT1208
         Me.txtSI32.NnsSelAll = True
         Me.txtSI32.Nnsﾏｲﾅｽ = False
         Me.txtSI32.Size = New System.Drawing.Size(234, 22)
-        Me.txtSI32.TabIndex = F郵便
+        Me.txtSI32.TabIndex = 20
         Me.txtSI32.Tag = "32"
         Me.txtSI32.Text = "カナ"
         Me.txtSI32.Visible = False
@@ -1839,7 +1839,7 @@ Partial Class mFrmMT1208
         Me.txtKANA.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.txtKANA.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.txtKANA.Location = New System.Drawing.Point(161, 165)
-        Me.txtKANA.MaxLength = F郵便
+        Me.txtKANA.MaxLength = 20
         Me.txtKANA.Name = "txtKANA"
         Me.txtKANA.NnsCharMode = NnsTextBox.NnsTextBox.CHAR_MODE.EisuKana
         Me.txtKANA.NnsDecimal = 0
@@ -1847,7 +1847,7 @@ Partial Class mFrmMT1208
         Me.txtKANA.NnsErrValue = False
         Me.txtKANA.NnsExitCheck = True
         Me.txtKANA.NnsFormat = ""
-        Me.txtKANA.NnsMaxByte = F郵便
+        Me.txtKANA.NnsMaxByte = 20
         Me.txtKANA.NnsMaxValue = CType(9999, Decimal)
         Me.txtKANA.NnsMinValue = CType(0, Decimal)
         Me.txtKANA.NnsMode = NnsTextBox.NnsTextBox.USE_MODE.EisuKana
