@@ -227,55 +227,55 @@ Partial Public Class mFrmMT1208
         With Me.CntFP
             .mcntFPintF_FUNC(0) = True
 
-            .mcntFPintF_FUNC(1) = True
-            .mcntFPstrL_NAME(1) = "F1"
-            .mcntFPstrB_NAME(1) = "終了"
-            .mcntFPcolBColor(1) = System.Drawing.Color.LightCoral
-            .mcntFPcolFColor(1) = System.Drawing.Color.Black
+            .mcntFPintF_FUNC(F終了) = True
+            .mcntFPstrL_NAME(F終了) = "F1"
+            .mcntFPstrB_NAME(F終了) = "終了"
+            .mcntFPcolBColor(F終了) = System.Drawing.Color.LightCoral
+            .mcntFPcolFColor(F終了) = System.Drawing.Color.Black
 
             ' F3 (stop), F11 (search), F12 (run) and slot 20 start disabled and are shown only
             ' once the state set below is applied.
-            .mcntFPintF_FUNC(3) = False
-            .mcntFPstrL_NAME(3) = "F3"
-            .mcntFPstrB_NAME(3) = "中止"
-            .mcntFPcolBColor(3) = System.Drawing.Color.LightPink
-            .mcntFPcolFColor(3) = System.Drawing.Color.Red
+            .mcntFPintF_FUNC(F中止) = False
+            .mcntFPstrL_NAME(F中止) = "F3"
+            .mcntFPstrB_NAME(F中止) = "中止"
+            .mcntFPcolBColor(F中止) = System.Drawing.Color.LightPink
+            .mcntFPcolFColor(F中止) = System.Drawing.Color.Red
 
-            .mcntFPintF_FUNC(5) = True
-            .mcntFPstrL_NAME(5) = "F5"
-            .mcntFPstrB_NAME(5) = "フリー"
-            .mcntFPcolBColor(5) = gcolBフリー
-            .mcntFPcolFColor(5) = gcolFフリー
+            .mcntFPintF_FUNC(Fフリー) = True
+            .mcntFPstrL_NAME(Fフリー) = "F5"
+            .mcntFPstrB_NAME(Fフリー) = "フリー"
+            .mcntFPcolBColor(Fフリー) = gcolBフリー
+            .mcntFPcolFColor(Fフリー) = gcolFフリー
 
-            .mcntFPintF_FUNC(6) = True
-            .mcntFPstrL_NAME(6) = "F6"
-            .mcntFPstrB_NAME(6) = "新規"
-            .mcntFPcolBColor(6) = gcolB新規
-            .mcntFPcolFColor(6) = gcolF新規
+            .mcntFPintF_FUNC(F新規) = True
+            .mcntFPstrL_NAME(F新規) = "F6"
+            .mcntFPstrB_NAME(F新規) = "新規"
+            .mcntFPcolBColor(F新規) = gcolB新規
+            .mcntFPcolFColor(F新規) = gcolF新規
 
-            .mcntFPintF_FUNC(7) = True
-            .mcntFPstrL_NAME(7) = "F7"
-            .mcntFPstrB_NAME(7) = "変更"
-            .mcntFPcolBColor(7) = gcolB変更
-            .mcntFPcolFColor(7) = gcolF変更
+            .mcntFPintF_FUNC(F変更) = True
+            .mcntFPstrL_NAME(F変更) = "F7"
+            .mcntFPstrB_NAME(F変更) = "変更"
+            .mcntFPcolBColor(F変更) = gcolB変更
+            .mcntFPcolFColor(F変更) = gcolF変更
 
-            .mcntFPintF_FUNC(8) = True
-            .mcntFPstrL_NAME(8) = "F8"
-            .mcntFPstrB_NAME(8) = "削除"
-            .mcntFPcolBColor(8) = gcolB削除
-            .mcntFPcolFColor(8) = gcolF削除
+            .mcntFPintF_FUNC(F削除) = True
+            .mcntFPstrL_NAME(F削除) = "F8"
+            .mcntFPstrB_NAME(F削除) = "削除"
+            .mcntFPcolBColor(F削除) = gcolB削除
+            .mcntFPcolFColor(F削除) = gcolF削除
 
-            .mcntFPintF_FUNC(9) = True  '印字
-            .mcntFPstrL_NAME(9) = "F9"
-            .mcntFPstrB_NAME(9) = "出力"
-            .mcntFPcolBColor(9) = gcolB印字
-            .mcntFPcolFColor(9) = gcolF印字
+            .mcntFPintF_FUNC(F出力) = True  '印字
+            .mcntFPstrL_NAME(F出力) = "F9"
+            .mcntFPstrB_NAME(F出力) = "出力"
+            .mcntFPcolBColor(F出力) = gcolB印字
+            .mcntFPcolFColor(F出力) = gcolF印字
 
-            .mcntFPintF_FUNC(11) = False
-            .mcntFPstrL_NAME(11) = "F11"
-            .mcntFPstrB_NAME(11) = "検索"
-            .mcntFPcolBColor(11) = System.Drawing.Color.LightGray
-            .mcntFPcolFColor(11) = System.Drawing.Color.Black
+            .mcntFPintF_FUNC(F検索) = False
+            .mcntFPstrL_NAME(F検索) = "F11"
+            .mcntFPstrB_NAME(F検索) = "検索"
+            .mcntFPcolBColor(F検索) = System.Drawing.Color.LightGray
+            .mcntFPcolFColor(F検索) = System.Drawing.Color.Black
 
             .mcntFPintF_FUNC(F実行) = False
             .mcntFPstrL_NAME(F実行) = "F12"
@@ -374,10 +374,10 @@ Partial Public Class mFrmMT1208
             mblnFButton_On = False
             '↓中止押したときの場合分け
         Else
-            If intI = 1 Or intI = 3 Or intI = F担当 Then
+            If intI = F終了 Or intI = F中止 Or intI = F担当 Then
                 ' Only F3 sets mbln中止; sub入力制限 consumes it once and skips the payment-day check on
                 ' the next Leave.
-                If intI = 3 Then
+                If intI = F中止 Then
                     mbln中止 = True
                 End If
             End If

@@ -227,13 +227,13 @@ Partial Public Class mFrmMT1208
 
         'ファンクションキー
 
-        Fkey(1) = True  '[F1]
-        Fkey(3) = True  '[F3]
-        Fkey(5) = True  '[F5]
-        Fkey(6) = True  '[F6]
-        Fkey(7) = True  '[F7]
-        Fkey(8) = True  '[F8]
-        Fkey(9) = True  '[F9]
+        Fkey(F終了) = True
+        Fkey(F中止) = True
+        Fkey(Fフリー) = True
+        Fkey(F新規) = True
+        Fkey(F変更) = True
+        Fkey(F削除) = True
+        Fkey(F出力) = True
         Fkey(F検索) = True
         ' Execute and postal-code keys start disabled after every reset.
         Fkey(F実行) = False
@@ -333,32 +333,32 @@ Partial Public Class mFrmMT1208
     Private Sub CntFP_cntFkey_Down(ByVal e As Integer) Handles CntFP.cntFkey_Down
 
         Select Case e
-            Case 1      '「F1」処理終了
+            Case F終了
 
                 Call subResetErr()
                 Me.Close()
 
-            Case 3
+            Case F中止
                 ' Left True after a reset; nothing here clears it.
                 mbln中止 = True
                 Call subResetErr()
                 Call sub画面初期化()
 
-            Case 5
-                mint処理区分 = 0
+            Case Fフリー
+                mint処理区分 = フリー
                 Call sub処理区分画面設定()
 
-            Case 6
-                mint処理区分 = 1
+            Case F新規
+                mint処理区分 = 新規
                 Call sub処理区分画面設定()
-            Case 7
-                mint処理区分 = 2
+            Case F変更
+                mint処理区分 = 変更
                 Call sub処理区分画面設定()
-            Case 8
-                mint処理区分 = 3
+            Case F削除
+                mint処理区分 = 削除
                 Call sub処理区分画面設定()
 
-            Case 9  'OUT
+            Case F出力
                 Call subOUT()
 
             Case F検索
@@ -464,27 +464,27 @@ Partial Public Class mFrmMT1208
     Private Sub sub処理区分画面設定()
         '処理区分の表示色を設定
         Select Case mint処理区分
-            Case 0
+            Case フリー
                 '「0」：フリー参照
                 Me.BackColor = gcolBフリー
                 lbl処理区分.ForeColor = gcolFフリー
                 lbl処理区分.Text = gstrフリー処理
-            Case 1
+            Case 新規
                 '「1」：新規登録
                 Me.BackColor = gcolB新規
                 lbl処理区分.ForeColor = gcolF新規
                 lbl処理区分.Text = gstr新規処理
-            Case 2
+            Case 変更
                 '「2」：変更
                 Me.BackColor = gcolB変更
                 lbl処理区分.ForeColor = gcolF変更
                 lbl処理区分.Text = gstr変更処理
-            Case 3
+            Case 削除
                 '「3」：削除
                 Me.BackColor = gcolB削除
                 lbl処理区分.ForeColor = gcolF削除
                 lbl処理区分.Text = gstr削除処理
-            Case 4
+            Case 出力
                 '印字
                 Me.BackColor = gcolB印字
                 lbl処理区分.ForeColor = gcolF印字

@@ -38,24 +38,24 @@ Partial Public Class mFrmMT1208
     Private Sub sub判定_Get(ByVal intSIIRE As Integer)
         ' An existing code is accepted only in modes 0, 2 and 3. Mode 1 is new registration, so a
         ' code already on file is rejected in the Else branch.
-        If mint処理区分 = 0 Or mint処理区分 = 2 Or mint処理区分 = 3 Then
+        If mint処理区分 = フリー Or mint処理区分 = 変更 Or mint処理区分 = 削除 Then
 
             Call sub仕入先内容表示()
             'データの引き取り
             Me.lbl2CD.Text = ""
             ' Mode 0 is turned into update (2). Mode 3 is kept as it is.
-            If mint処理区分 = 0 Then
-                mint処理区分 = 2  '更新
+            If mint処理区分 = フリー Then
+                mint処理区分 = 変更
             End If
             Call sub処理区分画面設定()
-            Fkey(3) = True
-            Fkey(7) = True
-            Fkey(8) = True
+            Fkey(F中止) = True
+            Fkey(F変更) = True
+            Fkey(F削除) = True
             Fkey(F実行) = True
-            Fkey(1) = False
-            Fkey(5) = False
-            Fkey(6) = False
-            Fkey(9) = False
+            Fkey(F終了) = False
+            Fkey(Fフリー) = False
+            Fkey(F新規) = False
+            Fkey(F出力) = False
             Fkey(F検索) = False
             Fkey(F担当) = False
             Fkey(F設定) = False
@@ -84,9 +84,9 @@ Partial Public Class mFrmMT1208
     Private Sub sub判定_Noget(ByVal intSIIRE As Integer)
         ' A missing code is accepted only in modes 0 and 1. Update and mode 3 need an existing
         ' record.
-        If mint処理区分 = 0 Or mint処理区分 = 1 Then
+        If mint処理区分 = フリー Or mint処理区分 = 新規 Then
             Me.lbl2CD.Text = ""
-            mint処理区分 = 1  '新規登録
+            mint処理区分 = 新規
 
             ' Defaults come from mstrNewSet, and each one must convert with CInt. Format "0" drops
             ' leading zeros, so "05" is shown as "5".
@@ -138,14 +138,14 @@ Partial Public Class mFrmMT1208
             Me.txtSI65.Text = Format(CInt(mudt項目Data(65).mstrNewSet), "0")
 
             Call sub処理区分画面設定()
-            Fkey(3) = True
+            Fkey(F中止) = True
             Fkey(F実行) = True
-            Fkey(1) = False
-            Fkey(5) = False
-            Fkey(6) = False
-            Fkey(7) = False
-            Fkey(8) = False
-            Fkey(9) = False
+            Fkey(F終了) = False
+            Fkey(Fフリー) = False
+            Fkey(F新規) = False
+            Fkey(F変更) = False
+            Fkey(F削除) = False
+            Fkey(F出力) = False
             Fkey(F検索) = False
             Fkey(F担当) = False
             Fkey(F設定) = False

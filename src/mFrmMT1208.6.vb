@@ -126,7 +126,7 @@ Partial Public Class mFrmMT1208
         End If
 
 
-        If mint処理区分 = 1 Then    '検索
+        If mint処理区分 = 新規 Then
 
             If gobjCommDB.FncGET_MSG(11, 11) Then
 
@@ -134,7 +134,7 @@ Partial Public Class mFrmMT1208
 
             End If
 
-        ElseIf mint処理区分 = 2 Then    '実行
+        ElseIf mint処理区分 = 変更 Then
 
             If gobjCommDB.FncGET_MSG(12, 12) Then
 
@@ -142,7 +142,7 @@ Partial Public Class mFrmMT1208
 
             End If
 
-        ElseIf mint処理区分 = 3 Then    '担当
+        ElseIf mint処理区分 = 削除 Then
 
             If gobjCommDB.FncGET_MSG(13, 13) Then
 
@@ -175,7 +175,7 @@ CheckOK:
 
             ' Mode 1 may only create a supplier code that does not exist yet. Every other mode
             ' requires the record to exist.
-            If mint処理区分 = 1 Then         '検索ボタンより呼ばれた場合
+            If mint処理区分 = 新規 Then
 
                 '1.仕入先が重複した場合
                 If blnExist仕入先 = True Then
@@ -190,7 +190,7 @@ CheckOK:
                     blnResult = fnc新規登録処理()
                 End If
 
-            Else                            '実行ボタンより呼ばれた場合
+            Else
 
                 '1.仕入先が存在しない場合
                 If blnExist仕入先 = False Then
@@ -202,7 +202,7 @@ CheckOK:
                     blnResult = False
                 Else
                     ' Any mode other than 1 or 2 reaches the delete branch.
-                    If mint処理区分 = 2 Then    '実行の場合
+                    If mint処理区分 = 変更 Then
                         blnResult = fnc変更処理()
                     Else                            '削除の場合
                         blnResult = fnc削除処理()
@@ -213,17 +213,17 @@ CheckOK:
 
             If blnResult = True Then
 
-                If mint処理区分 = 1 Then        '検索
+                If mint処理区分 = 新規 Then
 
                     CntFP.mcntFPstrMsg = "仕入先番号 : " & CStr(mintSIIRE) _
                          & " を新規登録しました。"
 
-                ElseIf mint処理区分 = 2 Then    '実行
+                ElseIf mint処理区分 = 変更 Then
 
                     CntFP.mcntFPstrMsg = "仕入先番号 : " & CStr(mintSIIRE) _
                          & " を変更登録しました。"
 
-                ElseIf mint処理区分 = 3 Then    '担当
+                ElseIf mint処理区分 = 削除 Then
 
                     CntFP.mcntFPstrMsg = "仕入先番号 : " & CStr(mintSIIRE) _
                         & " を削除しました。"
