@@ -20,11 +20,11 @@ Partial Public Class mFrmMT1208
         Dim mintPos2 As Integer     ' 列No 入力項目
         Dim mintPos3 As Integer     ' 列No Entry用項目
         Dim mintPos4 As Integer     ' 列No 補助項目
-        Dim mintIndex As Integer    ' Tabキーイベント
+        Dim mintIndex As Integer    ' タブ順
         Dim mintTabStop As Integer  ' Tab Enable/Disable
-        Dim mintHome As Integer     ' SHOW/HIDE
-        Dim mstrNewSet As String    ' 新規作成画面 Show/Hide
-        Dim mstrMemo1 As String     ' Oracle項目名
+        Dim mintHome As Integer     ' Home キーで開く検索のマスター
+        Dim mstrNewSet As String    ' 新規登録時の初期値
+        Dim mstrMemo1 As String     ' 入力時の説明 (lblMemo1)
         Dim mstrMemo2 As String     ' 項目名（検証用）
     End Structure
 
@@ -101,20 +101,6 @@ Partial Public Class mFrmMT1208
         Dim Xml値引期間65 As String
     End Structure
 
-#Disable Warning IDE1006 ' 命名スタイル
-#Enable Warning IDE1006 ' 命名スタイル
-#Disable Warning IDE1006 ' 命名スタイル
-#Enable Warning IDE1006 ' 命名スタイル
-#Disable Warning IDE1006 ' 命名スタイル
-#Enable Warning IDE1006 ' 命名スタイル
-#Disable Warning IDE1006 ' 命名スタイル
-#Enable Warning IDE1006 ' 命名スタイル
-#Disable Warning IDE1006 ' 命名スタイル
-#Enable Warning IDE1006 ' 命名スタイル
-#Disable Warning IDE1006 ' 命名スタイル
-#Enable Warning IDE1006 ' 命名スタイル
-#Disable Warning IDE1006 ' 命名スタイル
-#Enable Warning IDE1006 ' 命名スタイル
     ''' <summary>
     ''' Places the label and the three-character entry box for item 56.
     ''' </summary>
@@ -190,25 +176,22 @@ Partial Public Class mFrmMT1208
     ''' text box, using their own record's line and column.
     ''' </summary>
     Private Sub sub支払予定1(i As Integer)
-        Dim idx As Integer
-        ' idx always equals i, so the record read and the array slots written are the same item.
-        idx = i
         lblSI58.Visible = True
-        lblSI58.Text = mudt項目Data(idx).mstrName
-        lblSI58.Top = mudt項目Data(idx).mintLine
-        lblSI58.Left = mudt項目Data(idx).mintPos1
+        lblSI58.Text = mudt項目Data(i).mstrName
+        lblSI58.Top = mudt項目Data(i).mintLine
+        lblSI58.Left = mudt項目Data(i).mintPos1
 
         lbl2SI58.Visible = True
-        lbl2SI58.Top = mudt項目Data(idx).mintLine
-        lbl2SI58.Left = mudt項目Data(idx).mintPos3
+        lbl2SI58.Top = mudt項目Data(i).mintLine
+        lbl2SI58.Left = mudt項目Data(i).mintPos3
 
         With txtSI58
             .Visible = True
-            .Top = mudt項目Data(idx).mintLine
-            .Left = mudt項目Data(idx).mintPos2
-            .TabIndex = mudt項目Data(idx).mintIndex
-            .Tag = mudt項目Data(idx).mintTag
-            .TabStop = mudt項目Data(idx).mintTabStop
+            .Top = mudt項目Data(i).mintLine
+            .Left = mudt項目Data(i).mintPos2
+            .TabIndex = mudt項目Data(i).mintIndex
+            .Tag = mudt項目Data(i).mintTag
+            .TabStop = mudt項目Data(i).mintTabStop
             .MaxLength = 3
             .NnsMaxByte = 3
             ' The message promises 0-999, which matches the three-character limit set above.
@@ -216,10 +199,10 @@ Partial Public Class mFrmMT1208
         End With
 
         '仕入マスター項目名
-        gudtItmNM(i) = mudt項目Data(idx).mstrName
+        gudtItmNM(i) = mudt項目Data(i).mstrName
 
         '仕入マスター項目名
-        mudtItemNM(i) = mudt項目Data(idx).mstrMemo2
+        mudtItemNM(i) = mudt項目Data(i).mstrMemo2
     End Sub
 
     ''' <summary>
@@ -227,113 +210,103 @@ Partial Public Class mFrmMT1208
     ''' routines.
     ''' </summary>
     Private Sub sub支払予定2(i As Integer)
-        Dim idx As Integer
-        idx = i
         With txtSI59
             .Visible = True
-            .Top = mudt項目Data(idx).mintLine
-            .Left = mudt項目Data(idx).mintPos2
-            .TabIndex = mudt項目Data(idx).mintIndex
-            .Tag = mudt項目Data(idx).mintTag
-            .TabStop = mudt項目Data(idx).mintTabStop
+            .Top = mudt項目Data(i).mintLine
+            .Left = mudt項目Data(i).mintPos2
+            .TabIndex = mudt項目Data(i).mintIndex
+            .Tag = mudt項目Data(i).mintTag
+            .TabStop = mudt項目Data(i).mintTabStop
             .MaxLength = 3
             .NnsMaxByte = 3
             .NnsMsg = "入力は 0-999 です。"
         End With
 
         '仕入マスター項目名
-        gudtItmNM(i) = mudt項目Data(idx).mstrName
+        gudtItmNM(i) = mudt項目Data(i).mstrName
 
         '仕入マスター項目名
-        mudtItemNM(i) = mudt項目Data(idx).mstrMemo2
+        mudtItemNM(i) = mudt項目Data(i).mstrMemo2
     End Sub
 
     Private Sub sub支払予定3(i As Integer)
-        Dim idx As Integer
-        idx = i
         With txtSI60
             .Visible = True
-            .Top = mudt項目Data(idx).mintLine
-            .Left = mudt項目Data(idx).mintPos2
-            .TabIndex = mudt項目Data(idx).mintIndex
-            .Tag = mudt項目Data(idx).mintTag
-            .TabStop = mudt項目Data(idx).mintTabStop
+            .Top = mudt項目Data(i).mintLine
+            .Left = mudt項目Data(i).mintPos2
+            .TabIndex = mudt項目Data(i).mintIndex
+            .Tag = mudt項目Data(i).mintTag
+            .TabStop = mudt項目Data(i).mintTabStop
             .MaxLength = 3
             .NnsMaxByte = 3
             .NnsMsg = "入力は 0-999 です。"
         End With
 
         '仕入マスター項目名
-        gudtItmNM(i) = mudt項目Data(idx).mstrName
+        gudtItmNM(i) = mudt項目Data(i).mstrName
 
         '仕入マスター項目名
-        mudtItemNM(i) = mudt項目Data(idx).mstrMemo2
+        mudtItemNM(i) = mudt項目Data(i).mstrMemo2
     End Sub
 
     Private Sub sub支払予定4(i As Integer)
-        Dim idx As Integer
-        idx = i
         With txtSI61
             .Visible = True
-            .Top = mudt項目Data(idx).mintLine
-            .Left = mudt項目Data(idx).mintPos2
-            .TabIndex = mudt項目Data(idx).mintIndex
-            .Tag = mudt項目Data(idx).mintTag
-            .TabStop = mudt項目Data(idx).mintTabStop
+            .Top = mudt項目Data(i).mintLine
+            .Left = mudt項目Data(i).mintPos2
+            .TabIndex = mudt項目Data(i).mintIndex
+            .Tag = mudt項目Data(i).mintTag
+            .TabStop = mudt項目Data(i).mintTabStop
             .MaxLength = 3
             .NnsMaxByte = 3
             .NnsMsg = "入力は 0-999 です。"
         End With
 
         '仕入マスター項目名
-        gudtItmNM(i) = mudt項目Data(idx).mstrName
+        gudtItmNM(i) = mudt項目Data(i).mstrName
 
         '仕入マスター項目名
-        mudtItemNM(i) = mudt項目Data(idx).mstrMemo2
+        mudtItemNM(i) = mudt項目Data(i).mstrMemo2
     End Sub
 
     Private Sub sub支払予定5(i As Integer)
-        Dim idx As Integer
-        idx = i
         With txtSI62
             .Visible = True
-            .Top = mudt項目Data(idx).mintLine
-            .Left = mudt項目Data(idx).mintPos2
-            .TabIndex = mudt項目Data(idx).mintIndex
-            .Tag = mudt項目Data(idx).mintTag
-            .TabStop = mudt項目Data(idx).mintTabStop
+            .Top = mudt項目Data(i).mintLine
+            .Left = mudt項目Data(i).mintPos2
+            .TabIndex = mudt項目Data(i).mintIndex
+            .Tag = mudt項目Data(i).mintTag
+            .TabStop = mudt項目Data(i).mintTabStop
             .MaxLength = 3
             .NnsMaxByte = 3
             .NnsMsg = "入力は 0-999 です。"
         End With
 
         '仕入マスター項目名
-        gudtItmNM(i) = mudt項目Data(idx).mstrName
+        gudtItmNM(i) = mudt項目Data(i).mstrName
 
         '仕入マスター項目名
-        mudtItemNM(i) = mudt項目Data(idx).mstrMemo2
+        mudtItemNM(i) = mudt項目Data(i).mstrMemo2
     End Sub
 
     Private Sub sub支払予定6(i As Integer)
-        Dim idx As Integer
-        idx = i
         With txtSI63
             .Visible = True
-            .Top = mudt項目Data(idx).mintLine
-            .Left = mudt項目Data(idx).mintPos2
-            .TabIndex = mudt項目Data(idx).mintIndex
-            .Tag = mudt項目Data(idx).mintTag
-            .TabStop = mudt項目Data(idx).mintTabStop
+            .Top = mudt項目Data(i).mintLine
+            .Left = mudt項目Data(i).mintPos2
+            .TabIndex = mudt項目Data(i).mintIndex
+            .Tag = mudt項目Data(i).mintTag
+            .TabStop = mudt項目Data(i).mintTabStop
             .MaxLength = 3
             .NnsMaxByte = 3
             .NnsMsg = "入力は 0-999 です。"
         End With
 
         '仕入マスター項目名
-        gudtItmNM(i) = mudt項目Data(idx).mstrName
+        gudtItmNM(i) = mudt項目Data(i).mstrName
 
         '仕入マスター項目名
-        mudtItemNM(i) = mudt項目Data(idx).mstrMemo2
+        mudtItemNM(i) = mudt項目Data(i).mstrMemo2
     End Sub
 
     ''' <summary>

@@ -350,9 +350,7 @@ Partial Public Class mFrmMT1208
 #Region "テキストGotFocus"
     Private Sub subTextBox_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim intIndex As Integer
-        Dim NnsTxt As NnsTextBox.NnsTextBox
 
-        NnsTxt = CType(sender, NnsTextBox.NnsTextBox)
         ' The Tag must hold the item number, because it is used directly as the index into
         ' mudt項目Data.
         intIndex = CType(sender, NnsTextBox.NnsTextBox).Tag
@@ -362,7 +360,7 @@ Partial Public Class mFrmMT1208
     End Sub
 #End Region
 
-#Region "configrations"
+#Region "Fキーパネルのマウス"
     Private Sub CntFP_cntFkey_Mouse(ByVal e As Boolean, ByVal intI As Integer) Handles CntFP.cntFkey_Mouse
         Dim intIndex As Integer
 
@@ -386,7 +384,7 @@ Partial Public Class mFrmMT1208
     End Sub
 #End Region
 
-#Region "テキストリープ"
+#Region "テキストLeave"
     Private Sub subTextBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
 
         Dim NnsTxt As NnsTextBox.NnsTextBox
@@ -395,7 +393,7 @@ Partial Public Class mFrmMT1208
 
         mconCONTROL = Me.ActiveControl                      'Nnstextboxで作られた、activecontrolでfocusの動作が清書で、省略できない理由（一旦勝手に代入している）
         NnsTxt = CType(sender, NnsTextBox.NnsTextBox)
-        intIndex = CType(sender, NnsTextBox.NnsTextBox).Tag        'ターゲットで開いているトリプルキーのタグを拾ってくる・どんな種類でもタグは数値で割り当てている
+        intIndex = NnsTxt.Tag        'ターゲットで開いているトリプルキーのタグを拾ってくる・どんな種類でもタグは数値で割り当てている
         ' Checks, formatting and the re-focus below use mintTag rather than the Tag, so two boxes
         ' can share the rules of one item.
         intIndex2 = mudt項目Data(intIndex).mintTag      '基本的に「mintTag」は初期化のとき全てのインデックスと同じだが、実際に入力可能かを判定しているのは「mintTag」　集約項目の関連から分かる
@@ -409,11 +407,10 @@ Partial Public Class mFrmMT1208
         ' Records the item number of the last field the user left.
         mintLastControl = intIndex2
 
-        Dim list_index As Integer = CType(sender, NnsTextBox.NnsTextBox).TabIndex
         ' When the field being left has the last input tab index, focus goes to the F12 run key.
         ' NnsNextFocus is switched off around the move so the text box does not also move focus,
         ' then switched back on.
-        If gintLastNns = list_index Then
+        If gintLastNns = NnsTxt.TabIndex Then
             cntTextBox(intIndex2).NnsNextFocus = False
             subFocus実行()
             cntTextBox(intIndex2).NnsNextFocus = True

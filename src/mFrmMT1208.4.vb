@@ -192,9 +192,7 @@ Partial Public Class mFrmMT1208
     ''' <summary>
     ''' Each definition must split into at least 14 comma parts, or indexing strData throws.
     ''' </summary>
-    Private Sub sub各項目定義変換処理(ByVal strData() As String, ByVal intI As Integer)
-        Dim intN As Integer
-        intN = intI
+    Private Sub sub各項目定義変換処理(ByVal strData() As String, ByVal intN As Integer)
         mudt項目Data(intN).mstrName = strData(0)
         mudt項目Data(intN).mintLevel = strData(1)
         mudt項目Data(intN).mintTag = strData(2)
@@ -272,7 +270,7 @@ Partial Public Class mFrmMT1208
             Case System.Windows.Forms.Keys.F1 To System.Windows.Forms.Keys.F24 '「F1」～「F24」キー
                 ' Maps F1–F24 to 1–24 for the panel; F12 gives 123 - 112 + 1 = 12, which matches
                 ' F実行.
-                CntFP.cntFkey_Down_Chk(e.KeyCode - e.KeyCode.F1 + 1)
+                CntFP.cntFkey_Down_Chk(e.KeyCode - System.Windows.Forms.Keys.F1 + 1)
 
             Case System.Windows.Forms.Keys.Home
                 ' The active control's Tag must hold a slot number; an empty or non-numeric Tag

@@ -190,22 +190,18 @@ Partial Public Class mFrmMT1208
     End Sub
 
     Private Sub sub住所_Get()
-        Dim strmsg As String
         Dim booSQL_Err As Boolean
         Dim blnRtn As Boolean
         Dim strSI6 As String
-        Dim strTEMP As String
 
         booSQL_Err = True  '初期値
         ' Takes the hyphen out and puts it back after three digits. "123-4567" becomes "1234567",
         ' then "123-4567" again.
         strSI6 = Me.txtSI6.Text.Replace("-", "")
 
-        strTEMP = Me.txtSI6.Text
-        Me.txtSI6.Text = strSI6
         Me.txtSI6.Text = Mid(strSI6, 1, 3) + "-" + Mid(strSI6, 4, 7)
 
-        If Me.txtSI6.Text = "" Then Me.txtSI6.Text = CStr(0)
+        If Me.txtSI6.Text = "" Then Me.txtSI6.Text = "0"
         gobjZIPMF.mudtZIPMF = New clsZIPMF.mclsZIPMF.Data(0) {}
         With gobjZIPMF
             .mudtZIPMF(0).mintCD = CInt(strSI6)

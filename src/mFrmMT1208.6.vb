@@ -18,8 +18,6 @@ Partial Public Class mFrmMT1208
         '----------------------------------------------------------------------------
         '2byteだけをセットされる予定
 
-        Dim Str修 As String
-
         ' The target box is chosen by the Tag of the focused control, not by which event fired. A
         ' Tag other than 3 or 31 changes nothing.
         Select Case CInt(Me.ActiveControl.Tag)
@@ -27,21 +25,17 @@ Partial Public Class mFrmMT1208
                 If strFurigana <> "" Then
                     ' Each reading is appended to what is already in the kana box, so it builds up
                     ' while typing. An empty reading clears the box instead.
-                    Me.txtKANA.Text = (Me.txtKANA.Text & strFurigana)
-
-                    Str修 = Me.txtKANA.Text
-                    Me.txtKANA.Text = sub文字修正(Str修, 40)
+                    Me.txtKANA.Text = Me.txtKANA.Text & strFurigana
+                    Me.txtKANA.Text = sub文字修正(Me.txtKANA.Text, 40)
                 Else
                     Me.txtKANA.Text = ""
                 End If
 
             Case 31
                 If strFurigana <> "" Then
-                    Me.txtSI32.Text = (Me.txtSI32.Text & strFurigana)
-
-                    Str修 = Me.txtSI32.Text
+                    Me.txtSI32.Text = Me.txtSI32.Text & strFurigana
                     ' The holder name's kana is limited to 20 bytes, the supplier name's to 40.
-                    Me.txtSI32.Text = sub文字修正(Str修, 20)
+                    Me.txtSI32.Text = sub文字修正(Me.txtSI32.Text, 20)
                 Else
                     Me.txtSI32.Text = ""
                 End If

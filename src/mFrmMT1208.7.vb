@@ -447,14 +447,8 @@ Partial Public Class mFrmMT1208
             mudtItemNM(i) = mudt項目Data(i).mstrMemo2
         End With
     End Sub
-    ''' <summary>
-    ''' ii is always equal to i, so label and box use the same row.
-    ''' </summary>
     Private Sub sub代表者名(ByVal i As Integer)
-        Dim ii As Integer
-
         '代表者名
-        ii = i
         With lblSI5
             .Visible = True
             .Text = mudt項目Data(i).mstrName
@@ -464,20 +458,19 @@ Partial Public Class mFrmMT1208
         With txtSI5
             .Visible = True
             ' The box shares the label's row and sits at the second column position.
-            .Top = mudt項目Data(ii).mintLine
-            .Left = mudt項目Data(ii).mintPos2
-            .TabIndex = mudt項目Data(ii).mintIndex
-            .Tag = mudt項目Data(ii).mintTag
-            .TabStop = mudt項目Data(ii).mintTabStop
+            .Top = mudt項目Data(i).mintLine
+            .Left = mudt項目Data(i).mintPos2
+            .TabIndex = mudt項目Data(i).mintIndex
+            .Tag = mudt項目Data(i).mintTag
+            .TabStop = mudt項目Data(i).mintTabStop
             .MaxLength = 30
             .NnsMaxByte = 30
             .ImeMode = Windows.Forms.ImeMode.Hiragana
         End With
-        gudtItmNM(i) = mudt項目Data(ii).mstrName
-        mudtItemNM(i) = mudt項目Data(ii).mstrMemo2
+        gudtItmNM(i) = mudt項目Data(i).mstrName
+        mudtItemNM(i) = mudt項目Data(i).mstrMemo2
     End Sub
     Private Sub sub郵便番号(ByVal i As Integer)
-        Dim cur As Integer
         '郵便番号
         With lblSI6
             .Visible = True
@@ -485,20 +478,18 @@ Partial Public Class mFrmMT1208
             .Top = mudt項目Data(i).mintLine
             .Left = mudt項目Data(i).mintPos1
         End With
-
-        cur = i
         ' No length limit is set here, so the postal code box keeps whatever limit it already has.
         With txtSI6
             .Visible = True
-            .Top = mudt項目Data(cur).mintLine
-            .Left = mudt項目Data(cur).mintPos2
-            .TabIndex = mudt項目Data(cur).mintIndex
-            .Tag = mudt項目Data(cur).mintTag
-            .TabStop = mudt項目Data(cur).mintTabStop
+            .Top = mudt項目Data(i).mintLine
+            .Left = mudt項目Data(i).mintPos2
+            .TabIndex = mudt項目Data(i).mintIndex
+            .Tag = mudt項目Data(i).mintTag
+            .TabStop = mudt項目Data(i).mintTabStop
         End With
 
-        gudtItmNM(i) = mudt項目Data(cur).mstrName
-        mudtItemNM(i) = mudt項目Data(cur).mstrMemo2
+        gudtItmNM(i) = mudt項目Data(i).mstrName
+        mudtItemNM(i) = mudt項目Data(i).mstrMemo2
 
     End Sub
     Private Sub sub住所１(ByVal i As Integer)
@@ -546,7 +537,6 @@ Partial Public Class mFrmMT1208
         End With
     End Sub
     Private Sub sub電話番号(ByVal i As Integer)
-        Dim cur As Integer
         '電話番号
         With lblSI9
             .Visible = True
@@ -554,22 +544,20 @@ Partial Public Class mFrmMT1208
             .Top = mudt項目Data(i).mintLine
             .Left = mudt項目Data(i).mintPos1
         End With
-
-        cur = i
         With txtSI9
             .Visible = True
-            .Top = mudt項目Data(cur).mintLine
-            .Left = mudt項目Data(cur).mintPos2
-            .TabIndex = mudt項目Data(cur).mintIndex
-            .Tag = mudt項目Data(cur).mintTag
-            .TabStop = mudt項目Data(cur).mintTabStop
+            .Top = mudt項目Data(i).mintLine
+            .Left = mudt項目Data(i).mintPos2
+            .TabIndex = mudt項目Data(i).mintIndex
+            .Tag = mudt項目Data(i).mintTag
+            .TabStop = mudt項目Data(i).mintTabStop
             ' The phone number is limited to 15 characters and 15 bytes.
             .MaxLength = 15
             .NnsMaxByte = 15
         End With
 
-        gudtItmNM(i) = mudt項目Data(cur).mstrName
-        mudtItemNM(i) = mudt項目Data(cur).mstrMemo2
+        gudtItmNM(i) = mudt項目Data(i).mstrName
+        mudtItemNM(i) = mudt項目Data(i).mstrMemo2
     End Sub
 
 End Class
