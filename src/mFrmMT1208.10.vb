@@ -378,7 +378,7 @@ Partial Public Class mFrmMT1208
         mudtItemNM(i) = mudt項目Data(i).mstrMemo2
     End Sub
 
-    Private Sub Sub郵便番号新規()
+    Private Sub sub郵便番号新規()
         ' The lookup form is a shared instance. Mode and all three inputs are set before every
         ' ShowDialog, so values from an earlier lookup do not carry over.
         With gobjFrm郵便

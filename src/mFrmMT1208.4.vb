@@ -398,7 +398,7 @@ Partial Public Class mFrmMT1208
 
             Case F郵便
 
-                Call Sub郵便番号新規()
+                Call sub郵便番号新規()
 
                 ' Postal-code key works once, then stays off until enabled again.
                 Fkey(F郵便) = False

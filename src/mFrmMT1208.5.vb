@@ -167,7 +167,7 @@ Partial Public Class mFrmMT1208
     End Sub
     '*** コードタイプLostfocus*******************************************************************
     '*** 数値タイプ LostFocus *****************************************************************
-    Private Sub Tbox_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSI6.LostFocus
+    Private Sub txtSI6_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSI6.LostFocus
         Dim intSI6 As Integer
         If mblnChk_Cancel = True Then
         ElseIf txtSI6.Text.TrimEnd.Length > 0 Then

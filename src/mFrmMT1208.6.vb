@@ -26,7 +26,7 @@ Partial Public Class mFrmMT1208
                     ' Each reading is appended to what is already in the kana box, so it builds up
                     ' while typing. An empty reading clears the box instead.
                     Me.txtKANA.Text = Me.txtKANA.Text & strFurigana
-                    Me.txtKANA.Text = sub文字修正(Me.txtKANA.Text, 40)
+                    Me.txtKANA.Text = fnc文字修正(Me.txtKANA.Text, 40)
                 Else
                     Me.txtKANA.Text = ""
                 End If
@@ -35,7 +35,7 @@ Partial Public Class mFrmMT1208
                 If strFurigana <> "" Then
                     Me.txtSI32.Text = Me.txtSI32.Text & strFurigana
                     ' The holder name's kana is limited to 20 bytes, the supplier name's to 40.
-                    Me.txtSI32.Text = sub文字修正(Me.txtSI32.Text, 20)
+                    Me.txtSI32.Text = fnc文字修正(Me.txtSI32.Text, 20)
                 Else
                     Me.txtSI32.Text = ""
                 End If
@@ -46,7 +46,7 @@ Partial Public Class mFrmMT1208
     ''' Returns strWord converted to half-width and cut so its Shift_JIS byte count is no more than
     ''' intByte.
     ''' </summary>
-    Private Function sub文字修正(ByVal strWord As String, ByVal intByte As Integer) As String
+    Private Function fnc文字修正(ByVal strWord As String, ByVal intByte As Integer) As String
         '--------------------------------------------------------------
         '
         '機能：半角に変換し、指定バイト数以内に切り詰める
@@ -79,7 +79,7 @@ Partial Public Class mFrmMT1208
         Loop
 
 
-        sub文字修正 = strWord
+        fnc文字修正 = strWord
     End Function
 
     Private Sub sub実行処理()
