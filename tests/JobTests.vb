@@ -1,9 +1,9 @@
-''' <summary>One test a job of shared/PLAN.md, through the real program.</summary>
+''' <summary>One test for each job of the program, through the real program.</summary>
 <Collection("screen")>
 Public Class JobTests
 
     <Fact>
-    Public Sub Job01_StartSignsInAndLaysOutTheScreen()
+    Public Sub StartSignsInAndLaysOutTheScreen()
         Using s As New ProgramScreen
             Assert.Equal("MT1208 仕入先マスタ メンテナンス", s.Run(Function() s.Form.Text))
             Assert.Equal("仕入先マスタ メンテナンス", s.Header(0))
@@ -20,7 +20,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job02_LookUpShowsTheRecordInChangeMode()
+    Public Sub LookUpShowsTheRecordInChangeMode()
         Using s As New ProgramScreen
             s.Enter("txtCD", "1001")
             Assert.Equal("東西商事", s.Text("txtNM"))
@@ -30,7 +30,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job03_RegisterInsertsTheNewSupplier()
+    Public Sub RegisterInsertsTheNewSupplier()
         Using s As ProgramScreen = ProgramScreen.NewEntry(2001)
             Assert.Equal("新規登録", s.Mode())
             Assert.Equal({"2001", " 自仕入先　", "1"}, {s.Text("txtCYOUAICD"), s.Text("lblCYOUAINM"), s.Text("txtSI22")})
@@ -52,7 +52,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job04_ChangeWritesTheEditedFields()
+    Public Sub ChangeWritesTheEditedFields()
         Using s As New ProgramScreen
             ProgramScreen.Supplier(2002, "変更前商事")
             s.Enter("txtCD", "2002")
@@ -66,7 +66,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job05_DeleteRemovesTheSupplier()
+    Public Sub DeleteRemovesTheSupplier()
         Using s As New ProgramScreen
             ProgramScreen.Supplier(2003, "削除商事")
             s.Key(Keys.F8)
@@ -82,7 +82,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job06_ModeKeysSetTheModeAndF3AbandonsTheEntry()
+    Public Sub ModeKeysSetTheModeAndF3AbandonsTheEntry()
         Using s As New ProgramScreen
             s.Enter("txtCD", "1001")
             s.Key(Keys.F3)
@@ -100,7 +100,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job07_F1ClosesTheProgram()
+    Public Sub F1ClosesTheProgram()
         Using s As New ProgramScreen
             s.Key(Keys.F1)
             Assert.True(s.Run(Function() s.Ended))
@@ -108,7 +108,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job08_OutputWritesTheSupplierMaster()
+    Public Sub OutputWritesTheSupplierMaster()
         Using s As New ProgramScreen
             Dim strPath As String = IO.Path.GetTempFileName()
             s.Key(Keys.F9)
@@ -124,7 +124,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job09_SearchPutsThePickedCodeInAndLooksItUp()
+    Public Sub SearchPutsThePickedCodeInAndLooksItUp()
         Using s As New ProgramScreen
             s.Key(Keys.F11)
             s.Pick("1001")
@@ -139,7 +139,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job10_ChangeOfStaffSignsInAfterThePassword()
+    Public Sub ChangeOfStaffSignsInAfterThePassword()
         Using s As New ProgramScreen
             Assert.True(s.Shown("txtSI26"))
             s.Key(Keys.F1, blnShift:=True)
@@ -153,7 +153,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job11_SettingsOpenBehindTheSuperPassword()
+    Public Sub SettingsOpenBehindTheSuperPassword()
         Using s As New ProgramScreen
             s.Key(Keys.F5, blnShift:=True)
             s.AnswerWith("btnOK", "txtPassWord", "9999")
@@ -165,7 +165,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job12_PostalCodeFillsTheAddress()
+    Public Sub PostalCodeFillsTheAddress()
         Using s As ProgramScreen = ProgramScreen.NewEntry(2004)
             s.Enter("txtSI6", "1000001")
             Assert.Equal({"100-0001", "東京都千代田区", "千代田"}, {s.Text("txtSI6"), s.Text("txtSI7"), s.Text("txtSI8")})
@@ -179,7 +179,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job13_UnknownPostalCodeIsRegistered()
+    Public Sub UnknownPostalCodeIsRegistered()
         Using s As New ProgramScreen
             ProgramScreen.Supplier(2005)
             ProgramScreen.Exec("DELETE FROM zipmf WHERE cd = 600001")
@@ -194,7 +194,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job14_SettlementPartner()
+    Public Sub SettlementPartner()
         Using s As ProgramScreen = ProgramScreen.NewEntry(2006)
             ProgramScreen.Supplier(2010, "南北物産")
             s.Enter("txtCYOUAICD", "0")
@@ -210,7 +210,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job15_TypingANameFillsItsReading()
+    Public Sub TypingANameFillsItsReading()
         Using s As ProgramScreen = ProgramScreen.NewEntry(2007)
             s.Type("txtNM", "やまだ")
             Assert.Equal("ﾔﾏﾀﾞ", s.Text("txtKANA"))
@@ -227,7 +227,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job16_InputRulesRefuseAndFormat()
+    Public Sub InputRulesRefuseAndFormat()
         Using s As ProgramScreen = ProgramScreen.NewEntry(2008)
             s.Enter("txtSI15", "32")
             Assert.Equal(" 入力は 1-31,と　99　です。", s.Answer())
@@ -246,7 +246,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job17_FieldsAboveTheStaffLevelStayHidden()
+    Public Sub FieldsAboveTheStaffLevelStayHidden()
         Using s As New ProgramScreen("TANTO=102")
             Assert.Equal("佐藤 花子", s.Header(9))
             Assert.False(s.Shown("txtSI26"))
@@ -256,7 +256,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Job18_KeysMoveTheFocusAndShowTheSecondRow()
+    Public Sub KeysMoveTheFocusAndShowTheSecondRow()
         Using s As ProgramScreen = ProgramScreen.NewEntry(2009)
             Assert.Equal("txtNM", s.Focused().Name)
             s.Key(Keys.Down)
