@@ -235,14 +235,14 @@ Partial Public Class mFrmMT1208
             gobjSiire.mbln有効(cur) = False
             mbln有効(cur) = False
 
-            If cntTextBox(cur) Is Nothing = False Then
+            If cntTextBox(cur) IsNot Nothing Then
                 cntTextBox(cur).Visible = False
             End If
 
-            If cntlbl(cur) Is Nothing = False Then
+            If cntlbl(cur) IsNot Nothing Then
                 cntlbl(cur).Visible = False
             End If
-            If cntlbl2(cur) Is Nothing = False Then
+            If cntlbl2(cur) IsNot Nothing Then
                 cntlbl2(cur).Visible = False
             End If
             ' A level of 0 or less keeps the field hidden for everyone.

@@ -11,7 +11,7 @@ Partial Public Class mFrmMT1208
 
         mconCONTROL = Me.ActiveControl
         If mblnChk_Cancel = True Or txtCD.NnsErrValue = True Then
-        ElseIf ((Me.txtCD.Text = Nothing)) Then
+        ElseIf Me.txtCD.Text = Nothing Then
             Me.txtCD.Focus()
             mblnERR_On = True
         Else
